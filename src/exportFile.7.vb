@@ -20,6 +20,8 @@ Partial Public Class exportFile
         Dim cnt As Integer = 0
         Dim rcnt As Integer = 0
         Dim offset As Integer = 0
+        ' The bet fields in the order of the 19 spreadsheet columns, for the XML and TXT forms.
+        Dim betFields() As String = {"tid", "dat", "chl", "flx", "qip", "fcs", "tcs", "unt", "usr", "stk", "sys", "typ", "bop", "bts", "wnd", "rac", "amt", "rfd", "shp"}
 
         xPath = String.Empty
         sPath = String.Empty
@@ -187,12 +189,11 @@ Partial Public Class exportFile
                             x.WriteStartDocument()
                             x.WriteStartElement("BetsReport")
 
-                            For cnt = 0 To pb.cnt - 1
+                            For cnt = 0 To bs.cnt - 1
                                 x.WriteStartElement("Bets")
-                                x.WriteElementString("ser", pb.betsPaid(cnt).tic)
-                                x.WriteElementString("cdt", pb.betsPaid(cnt).cdt)
-                                x.WriteElementString("ctm", pb.betsPaid(cnt).ctm)
-                                x.WriteElementString("pay", pb.betsPaid(cnt).pay.ToString("N"))
+                                For Each f As String In betFields
+                                    x.WriteElementString(f, CStr(CallByName(bs.bets(cnt), f, CallType.Get)))
+                                Next
                                 x.WriteEndElement()
                             Next
 
@@ -214,16 +215,10 @@ Partial Public Class exportFile
                             ofile.WriteLine("BetsReport")
                             ofile.WriteLine("Bets")
 
-                            For cnt = 0 To pb.cnt - 1
+                            For cnt = 0 To bs.cnt - 1
                                 ' sPath is reused here as the buffer for each comma-separated
                                 ' line.
-                                sPath = pb.betsPaid(cnt).tic + ","
-                                sPath += pb.betsPaid(cnt).cdt + ","
-                                sPath += pb.betsPaid(cnt).ctm + ","
-                                ' The "N" format uses the current culture's group separator and
-                                ' two decimals. For example, 1234.5 becomes 1,234.50 under en-US,
-                                ' which puts a comma inside the amount.
-                                sPath += pb.betsPaid(cnt).pay.ToString("N")
+                                sPath = String.Join(",", betFields.Select(Function(f) CStr(CallByName(bs.bets(cnt), f, CallType.Get))))
 
                                 ofile.WriteLine(sPath)
                             Next

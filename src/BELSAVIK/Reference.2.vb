@@ -54,6 +54,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeBetViewPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeBetViewPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Same pattern for the makeCashSummaryPDF call. Result throws if the call failed or was
     ''' cancelled.
@@ -82,6 +86,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeCashSummaryPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeCashSummaryPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeCashReportPDF call, with the same rule that Result is read only after
     ''' checking Error and Cancelled.
@@ -108,6 +116,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeCashReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeCashReportPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTracksReportPDF call. Only the first returned value is exposed.
     ''' </summary>
@@ -133,6 +145,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTracksReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTracksReportPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTransactionsPDF call. The results array is kept by reference, not copied.
     ''' </summary>
@@ -157,6 +173,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTransactionsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTransactionsPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeCIDTransactionsPDF call, following the same Result rules as the classes
@@ -184,6 +204,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeCIDTransactionsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeCIDTransactionsPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTransactionsDatePDF call. Result throws instead of returning when Error
     ''' is set.
@@ -209,6 +233,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTransactionsDatePDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTransactionsDatePDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeTransactionsVenuePDF call. Result throws InvalidOperationException when
@@ -236,6 +264,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTransactionsVenuePDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTransactionsVenuePDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeEntriesPDF call. Only element 0 of the results is exposed.
     ''' </summary>
@@ -261,6 +293,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeEntriesPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeEntriesPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeOutsPDF call, with the same check-then-read order in Result.
     ''' </summary>
@@ -285,6 +321,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeOutsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeOutsPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeDayReportPDF call. Result is Nothing when the first returned value is
@@ -312,6 +352,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeDayReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeDayReportPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeVenueListPDF call, following the same Result rules.
     ''' </summary>
@@ -336,6 +380,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeVenueListPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeVenueListPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeTaxesPDF call. Read Result only after checking Error and Cancelled.
@@ -362,6 +410,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTaxesPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTaxesPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeComTotalsPDF call, following the same Result rules.
     ''' </summary>
@@ -386,6 +438,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeComTotalsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeComTotalsPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeOrgTotalsPDF call, following the same Result rules.
@@ -412,6 +468,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeOrgTotalsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeOrgTotalsPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeGrpTotalsPDF call, following the same Result rules.
     ''' </summary>
@@ -436,6 +496,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeGrpTotalsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeGrpTotalsPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeVenTotalsPDF call, following the same Result rules.
@@ -462,6 +526,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeVenTotalsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeVenTotalsPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTransfersReportPDF call. Only the first returned value is exposed.
     ''' </summary>
@@ -486,6 +554,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTransfersReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTransfersReportPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeTillDropSweepPDF call, following the same Result rules.
@@ -512,6 +584,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTillDropSweepPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTillDropSweepPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTellerCashReportPDF call, following the same Result rules.
     ''' </summary>
@@ -536,6 +612,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerCashReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerCashReportPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeTellerCashSummaryPDF call, following the same Result rules.
@@ -562,6 +642,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerCashSummaryPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerCashSummaryPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTellerTransactionsPDF call, following the same Result rules.
     ''' </summary>
@@ -586,6 +670,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerTransactionsPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerTransactionsPDFCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the makeTellerTransactionsVenuePDF call, following the same Result rules.
@@ -612,6 +700,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerTransactionsVenuePDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerTransactionsVenuePDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTellerListReportPDF call, following the same Result rules.
     ''' </summary>
@@ -637,6 +729,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerListReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerListReportPDFCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the makeTellerVenueReportPDF call, following the same Result rules.
     ''' </summary>
@@ -661,6 +757,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeTellerVenueReportPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeTellerVenueReportPDFCompletedEventArgs)
 
     ''' <summary>
     ''' This is an XML-mapped data type whose XmlType namespace must match the service's schema, or
@@ -1565,6 +1665,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeUTAccountDetailPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeUTAccountDetailPDFCompletedEventArgs)
+
 End Namespace
 
 Namespace BELSAVIK
@@ -1595,6 +1699,10 @@ Namespace BELSAVIK
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub redoUTAccountActivityCompletedEventHandler(ByVal sender As Object, ByVal e As redoUTAccountActivityCompletedEventArgs)
+
     ''' <summary>
     ''' Outcome of the redoUTAccountDetail call. Check Error and Cancelled before reading Result.
     ''' </summary>
@@ -1619,6 +1727,10 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub redoUTAccountDetailCompletedEventHandler(ByVal sender As Object, ByVal e As redoUTAccountDetailCompletedEventArgs)
 
     ''' <summary>
     ''' Outcome of the parseUTAccountDetail call. Only the first returned value is exposed through
@@ -1645,5 +1757,719 @@ Namespace BELSAVIK
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub parseUTAccountDetailCompletedEventHandler(ByVal sender As Object, ByVal e As parseUTAccountDetailCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class parseUTAccountActivityCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub parseUTAccountActivityCompletedEventHandler(ByVal sender As Object, ByVal e As parseUTAccountActivityCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class makeUTAccountActivityPDFCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub makeUTAccountActivityPDFCompletedEventHandler(ByVal sender As Object, ByVal e As makeUTAccountActivityPDFCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetOutsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Transactions
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Transactions)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetOutsCompletedEventHandler(ByVal sender As Object, ByVal e As GetOutsCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetIEtimeCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetIEtimeCompletedEventHandler(ByVal sender As Object, ByVal e As GetIEtimeCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetIEreservesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As EventReserves
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), EventReserves)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetIEreservesCompletedEventHandler(ByVal sender As Object, ByVal e As GetIEreservesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetIEeventCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As EventInfo
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), EventInfo)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetIEeventCompletedEventHandler(ByVal sender As Object, ByVal e As GetIEeventCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetPotsTidCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetPotsTidCompletedEventHandler(ByVal sender As Object, ByVal e As GetPotsTidCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetFilePathCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As FilePath
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), FilePath)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetFilePathCompletedEventHandler(ByVal sender As Object, ByVal e As GetFilePathCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class getTimeCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub getTimeCompletedEventHandler(ByVal sender As Object, ByVal e As getTimeCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetDBTracksCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As dbTracks
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), dbTracks)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetDBTracksCompletedEventHandler(ByVal sender As Object, ByVal e As GetDBTracksCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class getBannerCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Banner
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Banner)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub getBannerCompletedEventHandler(ByVal sender As Object, ByVal e As getBannerCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetEventCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As EventInfo
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), EventInfo)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetEventCompletedEventHandler(ByVal sender As Object, ByVal e As GetEventCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetSoccerEventCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Soccer
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Soccer)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetSoccerEventCompletedEventHandler(ByVal sender As Object, ByVal e As GetSoccerEventCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetEntriesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Entries
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Entries)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetEntriesCompletedEventHandler(ByVal sender As Object, ByVal e As GetEntriesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class getMapFlagCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Boolean)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub getMapFlagCompletedEventHandler(ByVal sender As Object, ByVal e As getMapFlagCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class getPoolsFlagCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Boolean)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub getPoolsFlagCompletedEventHandler(ByVal sender As Object, ByVal e As getPoolsFlagCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class LoadTrackMapCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Boolean)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub LoadTrackMapCompletedEventHandler(ByVal sender As Object, ByVal e As LoadTrackMapCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class LoadPoolsListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), Boolean)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub LoadPoolsListCompletedEventHandler(ByVal sender As Object, ByVal e As LoadPoolsListCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tid2TcdCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tid2TcdCompletedEventHandler(ByVal sender As Object, ByVal e As Tid2TcdCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tid2TrkCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tid2TrkCompletedEventHandler(ByVal sender As Object, ByVal e As Tid2TrkCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tid2SigCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tid2SigCompletedEventHandler(ByVal sender As Object, ByVal e As Tid2SigCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tid2SptCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tid2SptCompletedEventHandler(ByVal sender As Object, ByVal e As Tid2SptCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tid2NatCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tid2NatCompletedEventHandler(ByVal sender As Object, ByVal e As Tid2NatCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class Tps2TplCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), String)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub Tps2TplCompletedEventHandler(ByVal sender As Object, ByVal e As Tps2TplCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetTellerVenuesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As TellerVenuesClass
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), TellerVenuesClass)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetTellerVenuesCompletedEventHandler(ByVal sender As Object, ByVal e As GetTellerVenuesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Public Class GetVenTotalsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        '''<remarks/>
+        Public ReadOnly Property Result() As VenTotals
+            Get
+                Me.RaiseExceptionIfNecessary()
+                Return CType(Me.results(0), VenTotals)
+            End Get
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetVenTotalsCompletedEventHandler(ByVal sender As Object, ByVal e As GetVenTotalsCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub suspendTerminalsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub EnLogCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
 
 End Namespace

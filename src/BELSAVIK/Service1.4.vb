@@ -12,6 +12,22 @@ Namespace BELSAVIK
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        Public Event makeTellerTransactionsVenuePDFCompleted As makeTellerTransactionsVenuePDFCompletedEventHandler
+        
+        Public Event makeTellerListReportPDFCompleted As makeTellerListReportPDFCompletedEventHandler
+        
+        Public Event makeTellerVenueReportPDFCompleted As makeTellerVenueReportPDFCompletedEventHandler
+        
+        Public Event redoUTAccountDetailCompleted As redoUTAccountDetailCompletedEventHandler
+        
+        Public Event parseUTAccountDetailCompleted As parseUTAccountDetailCompletedEventHandler
+        
+        Public Event makeUTAccountDetailPDFCompleted As makeUTAccountDetailPDFCompletedEventHandler
+        
+        Public Event redoUTAccountActivityCompleted As redoUTAccountActivityCompletedEventHandler
+        
+        Public Event parseUTAccountActivityCompleted As parseUTAccountActivityCompletedEventHandler
+        
         ''' <summary>
         ''' One completion delegate per operation. Each is created on the first async call of that
         ''' operation and then kept for the life of the proxy.

@@ -8,6 +8,15 @@ Imports System.Xml.Serialization
 
 Namespace BELSAVIK
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="Service1Soap", [Namespace]:="http://www.webservice.example/"),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(grpinfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(transferinfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(TransfersClass)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(veninfo))>  _
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -36,6 +45,46 @@ Namespace BELSAVIK
         Private GetTellerVenuesOperationCompleted As System.Threading.SendOrPostCallback
         
         Private GetVenTotalsOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private useDefaultCredentialsSetExplicitly As Boolean
+        
+        '''<remarks/>
+        Public Sub New()
+            MyBase.New
+            Me.Url = Global.LanmeRio.My.MySettings.Default.LanmeRio_BELSAVIK_Service1
+            If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
+                Me.UseDefaultCredentials = true
+                Me.useDefaultCredentialsSetExplicitly = false
+            Else
+                Me.useDefaultCredentialsSetExplicitly = true
+            End If
+        End Sub
+        
+        '''<remarks/>
+        Public Shadows Property Url() As String
+            Get
+                Return MyBase.Url
+            End Get
+            Set
+                If (((Me.IsLocalFileSystemWebService(MyBase.Url) = true)  _
+                            AndAlso (Me.useDefaultCredentialsSetExplicitly = false))  _
+                            AndAlso (Me.IsLocalFileSystemWebService(value) = false)) Then
+                    MyBase.UseDefaultCredentials = false
+                End If
+                MyBase.Url = value
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Shadows Property UseDefaultCredentials() As Boolean
+            Get
+                Return MyBase.UseDefaultCredentials
+            End Get
+            Set
+                MyBase.UseDefaultCredentials = value
+                Me.useDefaultCredentialsSetExplicitly = true
+            End Set
+        End Property
         
         ''' <summary>
         ''' This raises getMapFlagCompleted when an asynchronous getMapFlag call finishes. arg is

@@ -12,6 +12,22 @@ Namespace BELSAVIK
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        Private makeBetViewPDFOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private makeCashSummaryPDFOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private makeCashReportPDFOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private makeTracksReportPDFOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Public Event makeBetViewPDFCompleted As makeBetViewPDFCompletedEventHandler
+        
+        Public Event makeCashSummaryPDFCompleted As makeCashSummaryPDFCompletedEventHandler
+        
+        Public Event makeCashReportPDFCompleted As makeCashReportPDFCompletedEventHandler
+        
+        Public Event makeTracksReportPDFCompleted As makeTracksReportPDFCompletedEventHandler
+        
         '''<remarks/>
         Public Event makeUTAccountActivityPDFCompleted As makeUTAccountActivityPDFCompletedEventHandler
         

@@ -2179,6 +2179,10 @@ Namespace VELBERO
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub populateUTDxmlFilesCompletedEventHandler(ByVal sender As Object, ByVal e As populateUTDxmlFilesCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.ComponentModel.DesignerCategoryAttribute("code")> _
@@ -2204,6 +2208,10 @@ Namespace VELBERO
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub GetBalanceCompletedEventHandler(ByVal sender As Object, ByVal e As GetBalanceCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.ComponentModel.DesignerCategoryAttribute("code")> _
@@ -2226,6 +2234,10 @@ Namespace VELBERO
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub RegisterNewCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterNewCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _
@@ -2250,6 +2262,10 @@ Namespace VELBERO
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub RegisterStatusCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterStatusCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.ComponentModel.DesignerCategoryAttribute("code")> _
@@ -2273,6 +2289,10 @@ Namespace VELBERO
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")> _
+    Public Delegate Sub CashierSessionCompletedEventHandler(ByVal sender As Object, ByVal e As CashierSessionCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _

@@ -10,6 +10,20 @@ Imports System.Xml.Serialization
 
 Namespace VELBERO
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="Service1Soap", [Namespace]:="http://gws.galvatec.com/"),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(raceinfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(Races)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(racruninfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(racrunnersinfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(Runners)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(runnersinfo)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(runsExtended)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(VenueSummary)),  _
+     System.Xml.Serialization.XmlIncludeAttribute(GetType(VenueSummaryinfo))>  _
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -34,6 +48,46 @@ Namespace VELBERO
         Private getBelsavikDateOperationCompleted As System.Threading.SendOrPostCallback
         
         Private enLogOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private useDefaultCredentialsSetExplicitly As Boolean
+        
+        '''<remarks/>
+        Public Sub New()
+            MyBase.New
+            Me.Url = Global.LanmeRio.My.MySettings.Default.LanmeRio_VELBERO_Service1
+            If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
+                Me.UseDefaultCredentials = true
+                Me.useDefaultCredentialsSetExplicitly = false
+            Else
+                Me.useDefaultCredentialsSetExplicitly = true
+            End If
+        End Sub
+        
+        '''<remarks/>
+        Public Shadows Property Url() As String
+            Get
+                Return MyBase.Url
+            End Get
+            Set
+                If (((Me.IsLocalFileSystemWebService(MyBase.Url) = true)  _
+                            AndAlso (Me.useDefaultCredentialsSetExplicitly = false))  _
+                            AndAlso (Me.IsLocalFileSystemWebService(value) = false)) Then
+                    MyBase.UseDefaultCredentials = false
+                End If
+                MyBase.Url = value
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Shadows Property UseDefaultCredentials() As Boolean
+            Get
+                Return MyBase.UseDefaultCredentials
+            End Get
+            Set
+                MyBase.UseDefaultCredentials = value
+                Me.useDefaultCredentialsSetExplicitly = true
+            End Set
+        End Property
         
         Public Event GetLidVenCompleted As GetLidVenCompletedEventHandler
         

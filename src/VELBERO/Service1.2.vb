@@ -12,6 +12,26 @@ Namespace VELBERO
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        Private populateUTDxmlFilesOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private GetBalanceOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private RegisterNewOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private RegisterStatusOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private CashierSessionOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Public Event populateUTDxmlFilesCompleted As populateUTDxmlFilesCompletedEventHandler
+        
+        Public Event GetBalanceCompleted As GetBalanceCompletedEventHandler
+        
+        Public Event RegisterNewCompleted As RegisterNewCompletedEventHandler
+        
+        Public Event RegisterStatusCompleted As RegisterStatusCompletedEventHandler
+        
+        Public Event CashierSessionCompleted As CashierSessionCompletedEventHandler
+        
         Public Event transferLogWriteCompleted As transferLogWriteCompletedEventHandler
         
         Public Event transferFundsCompleted As transferFundsCompletedEventHandler

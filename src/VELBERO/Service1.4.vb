@@ -8,6 +8,32 @@ Namespace VELBERO
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        Private GetRaceResultEXZOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private GetToteOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private GetTrackOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SetWinTaxFactorOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SetSaleTaxFactorOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SetTerminalFlagOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private setJobBalanceOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SetGRPpasswordOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SendMessageOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private ResetProgramOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private ResetCommunityOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private SetupGWSOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private GETInedaOperationCompleted As System.Threading.SendOrPostCallback
+        
         ''' <summary>
         ''' Two calls outstanding at the same time need distinct userState objects, because reusing
         ''' one still pending makes InvokeAsync throw. The same object lets a completion handler

@@ -536,6 +536,20 @@ Namespace VELBERO
             Me.GetCashReportAsync(org, grp, lid, sdt, edt, Nothing)
         End Sub
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.amtote.com/GetResults", RequestNamespace:="http://gws.amtote.com/", ResponseNamespace:="http://gws.amtote.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetResults(ByVal trk As String, ByVal dat As String, ByVal rcs As Integer, ByVal rce As Integer) As RaceResults
+            Dim results() As Object = Me.Invoke("GetResults", New Object() {trk, dat, rcs, rce})
+            Return CType(results(0),RaceResults)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.amtote.com/GetTransactions", RequestNamespace:="http://gws.amtote.com/", ResponseNamespace:="http://gws.amtote.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTransactions(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal sdt As String, ByVal edt As String) As Transactions
+            Dim results() As Object = Me.Invoke("GetTransactions", New Object() {lid, org, grp, sdt, edt})
+            Return CType(results(0),Transactions)
+        End Function
+        
     End Class
     
 End Namespace

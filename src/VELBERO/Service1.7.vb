@@ -558,6 +558,13 @@ Namespace VELBERO
             End If
         End Sub
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetPoolTotals", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetPoolTotals(ByVal dat As String, ByVal tid As String, ByVal rac As String) As poolTotals
+            Dim results() As Object = Me.Invoke("GetPoolTotals", New Object() {dat, tid, rac})
+            Return CType(results(0),poolTotals)
+        End Function
+        
     End Class
     
 End Namespace

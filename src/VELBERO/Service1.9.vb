@@ -12,8 +12,32 @@ Namespace VELBERO
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        Private tellerExistsOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellersAvailableOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerStartOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerSetupVenueOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerResetFloatOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerResetOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerSyncTotalsOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerGetTotalsOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private tellerChangePasswordOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private newLoginPasswordOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private ticketDetailOperationCompleted As System.Threading.SendOrPostCallback
+        
+        Private GetLidVenOperationCompleted As System.Threading.SendOrPostCallback
+        
         '''<remarks/>
-        Public Overloads Sub tellerExistsAsync(ByVal nam As String, ByVal cmy As String, ByVal org As String, ByVal grp As String, ByVal usr As String, ByVal userState As Object)
+        Public Overloads Sub tellerExistsAsync(ByVal nam As String, ByVal cmy As String, ByVal org As String, ByVal grp As String, ByVal userState As Object)
             ' The completion delegate is built on first use and kept in a field. Every later
             ' asynchronous call of this operation on the same instance reuses it instead of
             ' allocating a new one.

@@ -1,0 +1,10 @@
+#!/bin/bash
+# Stand-in for the thermal ticket printer: starts CUPS and adds a cups-pdf queue named "Thermal",
+# so that what the program prints lands as a PDF file (cups-pdf's output folder, ~/PDF for the
+# printing user, as set in /etc/cups/cups-pdf.conf).
+set -e
+pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
+for i in $(seq 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.2; done
+lpstat -p Thermal >/dev/null 2>&1 || lpadmin -p Thermal -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+cupsenable Thermal
+cupsaccept Thermal
