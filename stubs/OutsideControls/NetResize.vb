@@ -10,8 +10,7 @@ Imports System.Windows.Forms
 Namespace Softgroup.NetResize
 
     ''' <summary>
-    ''' Remembers the bounds of every control inside ParentControl (at EndInit, or when ParentControl is
-    ''' set outside BeginInit/EndInit) together with the parent's client size, and on each Resize of the
+    ''' Remembers the bounds of every control inside ParentControl (when the parent form is first shown) together with the parent's client size, and on each Resize of the
     ''' parent sets every remembered control to those bounds scaled by the parent's new client size over
     ''' the remembered one. Docked controls are left to the layout engine; their children are scaled.
     ''' </summary>
@@ -40,7 +39,7 @@ Namespace Softgroup.NetResize
                 If parentX IsNot Nothing Then RemoveHandler parentX.Resize, AddressOf Parent_Resize
                 parentX = value
                 If parentX IsNot Nothing Then AddHandler parentX.Resize, AddressOf Parent_Resize
-                If Not initializing Then RecordLayout()
+                If Not initializing Then RecordWhenShown()
             End Set
         End Property
 
@@ -59,6 +58,22 @@ Namespace Softgroup.NetResize
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             initializing = False
+            RecordWhenShown()
+        End Sub
+
+        ' A form is scaled to its font after InitializeComponent, before it is first shown; its layout
+        ' is recorded once that is done, so that the two scalings do not add up.
+        Private Sub RecordWhenShown()
+            Dim f As Form = TryCast(parentX, Form)
+            If f IsNot Nothing AndAlso Not f.Visible Then
+                AddHandler f.Shown, AddressOf Parent_Shown
+            Else
+                RecordLayout()
+            End If
+        End Sub
+
+        Private Sub Parent_Shown(ByVal sender As Object, ByVal e As EventArgs)
+            RemoveHandler CType(sender, Form).Shown, AddressOf Parent_Shown
             RecordLayout()
         End Sub
 
