@@ -119,9 +119,11 @@ Partial Public Class TermOrgsMain
     Private Sub TermOrgsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mfm = Me
         Dim ui As VELBERO.UserInfo
-        ' The login prompt comes back until the service accepts the user; Cancel ends the program.
+        Dim prompt As String = "ENTER COMMUNITY, USER AND PASSWORD"
+        ' The login prompt comes back with the service's answer until the service accepts the user;
+        ' Cancel ends the program.
         Do
-            If Not qes.message(0, "LOGIN", "ENTER COMMUNITY, USER AND PASSWORD") Then
+            If Not qes.message(0, "LOGIN", prompt) Then
                 Me.Close()
                 Exit Sub
             End If
@@ -134,7 +136,7 @@ Partial Public Class TermOrgsMain
                 ui.exm = ex.Message
             End Try
             If ui.exm = "success" Then Exit Do
-            qes.message(4, "LOGIN", ui.exm)
+            prompt = ui.exm
         Loop
         manager = qes.userOut
         managerLevel = ui.lev
