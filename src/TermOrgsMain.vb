@@ -158,6 +158,7 @@ Partial Public Class TermOrgsMain
         Next
         showSelection()
         _inactiveTimeRetriever = New cIdleTime
+        balanceTimer_Tick(balanceTimer, EventArgs.Empty)
         balanceTimer.Start()
         InactivityTimer.Start()
         Timer1.Start()
@@ -298,6 +299,7 @@ Partial Public Class TermOrgsMain
         tid = ""
         lid = 0
         gdx = -1
+        lstTid.SelectedItems.Clear()
         loadVenues()
         showSelection()
     End Sub

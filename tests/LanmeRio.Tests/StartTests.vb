@@ -26,4 +26,13 @@ Public Class StartTests
         UI.Do(Sub() m.Close())
     End Sub
 
+    <Fact>
+    Public Sub CancelAtTheLoginClosesTheMainWindow()
+        Dim m As TermOrgsMain = UI.Do(Function() New TermOrgsMain)
+        Dim r As IAsyncResult = UI.Begin(Sub() m.Show())
+        UI.Click(UI.WaitForm(Function(f) f Is qes), "btnCancel")
+        UI.Finish(r)
+        Assert.True(UI.Do(Function() m.IsDisposed OrElse Not m.Visible))
+    End Sub
+
 End Class
