@@ -58,7 +58,7 @@ Public Class SndMsg
         If MessageBox.Show("Do you want to send the text", cmy & "  Ticker Text", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             ' Line breaks become two spaces so the ticker gets one line, and each single quote is
             ' doubled ("it's" is sent as "it''s"). Unlike the preview, the text is not trimmed.
-            SL.Text = wsd.SendMessage(lid, grp, ven, txtMessage.Text.Replace(vbCrLf, "  ").Replace("'", "''"))
+            SL.Text = wsd.SendMessage(lid, org, grp, txtMessage.Text.Replace(vbCrLf, "  ").Replace("'", "''"))
         End If
     End Sub
 

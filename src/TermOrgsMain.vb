@@ -419,7 +419,7 @@ Partial Public Class TermOrgsMain
     Private Sub exportTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles exportTimer.Tick
         If DateTime.Now < alarm1 Then Exit Sub
         alarm1 = DateTime.Today.AddDays(1)
-        If exp Is Nothing OrElse exp.IsDisposed Then exp = New exportFile
+        If exp Is Nothing OrElse exp.IsDisposed Then exp = New exportFile : exp.setDefaults()
         exp.exportOnTimer()
     End Sub
 

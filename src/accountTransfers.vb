@@ -128,7 +128,7 @@ Public Class accountTransfers
           lstVenues.Items(dc).SubItems(6).Text = tf.dbl.ToString("N") & " " & xc
           labComplete.Text = "COMPLETE"
         Else
-          labComplete.Text = l
+          labComplete.Text = tf.exm
           lit = New System.Windows.Forms.ListViewItem : lit.Text = "ERROR " & tf.dbl.ToString("N") & " " & xc
           lit.SubItems.Add("FROM " & venS.ToString & " TO " & venD.ToString)
         End If

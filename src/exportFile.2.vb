@@ -71,7 +71,7 @@ Partial Public Class exportFile
         If Not Directory.Exists(folder) Then
             Try
                 Directory.CreateDirectory(folder)
-            Catch e As IOException
+            Catch e As Exception
                 If qes.message(3, "FILE I/O ERROR", e.Message) Then
                     Return String.Empty
                 End If
