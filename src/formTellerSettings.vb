@@ -189,6 +189,10 @@ Public Class formTellerSettings
 
                 If res(0) = "success" Then
                     itm.SubItems(8).Text = res(8)
+                    If chkDropReceipt.Checked Then
+                        Dim rcp As String = New Reports().dropReceipt(res)
+                        If rcp <> "success" Then updateMessage(rcp.ToUpper)
+                    End If
                 Else
                     updateMessage(res(0).ToUpper)
                 End If
