@@ -116,6 +116,7 @@ Partial Public Class TermOrgsMain
     Friend WithEvents labOrganization As System.Windows.Forms.Label
     Friend WithEvents labCommunity As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
+
     Private Sub TermOrgsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mfm = Me
         Dim ui As VELBERO.UserInfo

@@ -10,9 +10,10 @@ Imports System.Windows.Forms
 Namespace Softgroup.NetResize
 
     ''' <summary>
-    ''' Remembers the bounds of every control inside ParentControl (when the parent form is first shown) together with the parent's client size, and on each Resize of the
-    ''' parent sets every remembered control to those bounds scaled by the parent's new client size over
-    ''' the remembered one. Docked controls are left to the layout engine; their children are scaled.
+    ''' Remembers the bounds of every control inside ParentControl (when the parent form is first
+    ''' shown) together with the parent's client size, and on each Resize of the parent sets every
+    ''' remembered control to those bounds scaled by the parent's new client size over the
+    ''' remembered one. Docked controls are left to the layout engine; their children are scaled.
     ''' </summary>
     Public Class NetResize
         Inherits Component

@@ -118,7 +118,9 @@ Public NotInheritable Class UI
 
     ''' <summary>The main window, logged in once as the seeded top-level manager.</summary>
     Public Shared Function LoggedIn() As TermOrgsMain
-        If main Is Nothing OrElse [Do](Function() main.IsDisposed) Then
+        ' A window that another test started since is the one the program's globals point at now.
+        If main Is Nothing OrElse [Do](Function() main.IsDisposed OrElse mfm IsNot main) Then
+            If main IsNot Nothing Then [Do](Sub() If Not main.IsDisposed Then main.Close())
             main = [Do](Function() New TermOrgsMain)
             Dim r As IAsyncResult = Begin(Sub() main.Show())
             AnswerLogin(Seed.Cmy, Seed.User, Seed.Password)
