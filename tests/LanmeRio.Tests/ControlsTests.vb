@@ -7,6 +7,10 @@ Imports System.Threading
 ''' </summary>
 Public Class ControlsTests
 
+    Public Sub New()
+        UI.Start()
+    End Sub
+
     ''' <summary>Sends a left click at p to c the way the message loop hands it over: button down, then up.</summary>
     Private Shared Sub ClickAt(c As Control, p As Point)
         Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)

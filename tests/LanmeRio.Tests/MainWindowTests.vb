@@ -9,6 +9,10 @@ Imports System.Threading
 ''' </summary>
 Public Class MainWindowTests
 
+    Public Sub New()
+        UI.Start()
+    End Sub
+
     ''' <summary>Raises Click on a list or check box as a user's click does (they have no PerformClick).</summary>
     Private Shared Sub UserClick(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

@@ -1,5 +1,9 @@
 Public Class StartTests
 
+    Public Sub New()
+        UI.Start()
+    End Sub
+
     <Fact>
     Public Sub LoginShowsTheCommunityOnTheMainWindow()
         Dim m As TermOrgsMain = UI.LoggedIn()

@@ -9,6 +9,10 @@ Imports System.Threading
 ''' window it used, so the next UI.LoggedIn() starts from a fresh login.
 ''' </summary>
 Public Class TellerManagerTests
+
+    Public Sub New()
+        UI.Start()
+    End Sub
     Private Const Thermal As String = "Thermal"
     Private Const PrintFolder As String = "/root/PDF"
 

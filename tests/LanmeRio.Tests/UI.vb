@@ -13,7 +13,11 @@ Public NotInheritable Class UI
     Private Shared ReadOnly gate As New Object
     Private Shared main As TermOrgsMain
 
-    Private Shared Sub Start()
+    ''' <summary>
+    ''' Starts the UI thread and creates the program's globals (its shared windows among them) on it;
+    ''' every test class calls this first, so no window is ever created on a test thread.
+    ''' </summary>
+    Public Shared Sub Start()
         SyncLock gate
             If ctl IsNot Nothing Then Return
             WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("BACKEND_PORT"), "8080"))
@@ -30,6 +34,7 @@ Public NotInheritable Class UI
             t.IsBackground = True
             t.Start()
             ready.WaitOne()
+            ctl.Invoke(New Action(Sub() Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(GetType(TermOrgsMod).TypeHandle)))
         End SyncLock
     End Sub
 

@@ -8,6 +8,10 @@ Imports OfficeOpenXml
 ''' </summary>
 Public Class WindowsTests
 
+    Public Sub New()
+        UI.Start()
+    End Sub
+
     Private Shared ReadOnly Today As Date = Date.Today
 
     ''' <summary>
