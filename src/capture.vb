@@ -1,6 +1,6 @@
 ''' <summary>
-''' The camera window. No camera is driven: it is a plain window that the camera button of the
-''' teller manager shows and closes.
+''' Stand-in for the camera window: no camera is driven. It is a plain window that the camera
+''' button of the teller manager shows and closes.
 ''' </summary>
 Public Class capture
     Inherits System.Windows.Forms.Form

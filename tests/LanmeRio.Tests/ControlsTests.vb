@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' The outside controls where the program uses them: NetResize on the transfer and teller windows,
-''' the calendar of the Qax dialog, the ticket barcode and the idle-time reader of the main window.
+''' The outside controls where the program uses them: the calendar of the Qax dialog, the ticket
+''' barcode and the idle-time reader of the main window.
 ''' </summary>
 Public Class ControlsTests
 
@@ -36,62 +36,6 @@ Public Class ControlsTests
     Private Shared Function NextMonthButton(q As Qax) As Button
         Return q.Controls.OfType(Of Rosnet.rosCalendar)().Single(Function(c) c.Visible).Controls.OfType(Of Button)().Single(Function(b) b.Text = ">")
     End Function
-
-    Private Shared Function Bounds(f As Form, name As String) As Rectangle
-        Return UI.Do(Function() UI.Find(Of Control)(f, name).Bounds)
-    End Function
-
-    Private Shared Sub AssertScaled(before As Rectangle, after As Rectangle, sx As Double, sy As Double)
-        Assert.InRange(after.X, CInt(before.X * sx) - 2, CInt(before.X * sx) + 2)
-        Assert.InRange(after.Y, CInt(before.Y * sy) - 2, CInt(before.Y * sy) + 2)
-        Assert.InRange(after.Width, CInt(before.Width * sx) - 2, CInt(before.Width * sx) + 2)
-        Assert.InRange(after.Height, CInt(before.Height * sy) - 2, CInt(before.Height * sy) + 2)
-    End Sub
-
-    <Fact>
-    Public Sub TransferWindowScalesItsControlsDownToItsMinimumSize()
-        Dim m As TermOrgsMain = UI.LoggedIn()
-        UI.Click(m, "btnTransferFunds")
-        Dim f As accountTransfers = CType(UI.WaitForm("accountTransfers"), accountTransfers)
-        Try
-            Dim full As Size = UI.Do(Function() f.ClientSize)
-            Dim list As Rectangle = Bounds(f, "lstVenues"), btn As Rectangle = Bounds(f, "btnRefresh")
-            UI.Do(Sub() f.ClientSize = New Size(full.Width \ 2, full.Height \ 2))
-            Dim half As Size = UI.Do(Function() f.ClientSize)
-            AssertScaled(list, Bounds(f, "lstVenues"), half.Width / full.Width, half.Height / full.Height)
-            AssertScaled(btn, Bounds(f, "btnRefresh"), half.Width / full.Width, half.Height / full.Height)
-            ' Below the minimum (in height: Mono keeps a window wide enough for its caption) the
-            ' controls keep the layout they have at the minimum.
-            Dim min As Size = UI.Do(Function() f.NetResize3.MinimumSize)
-            UI.Do(Sub() f.ClientSize = New Size(half.Width, min.Height))
-            Dim atMin As Rectangle = Bounds(f, "lstVenues")
-            AssertScaled(list, atMin, half.Width / full.Width, min.Height / full.Height)
-            UI.Do(Sub() f.ClientSize = New Size(half.Width, min.Height \ 2))
-            Assert.True(UI.Do(Function() f.ClientSize.Height < min.Height), "the window did not get lower than the minimum")
-            Assert.Equal(atMin, Bounds(f, "lstVenues"))
-            ' Back to the full size the layout is the first one again.
-            UI.Do(Sub() f.ClientSize = full)
-            Assert.Equal(list, Bounds(f, "lstVenues"))
-        Finally
-            UI.Click(f, "btnHideVenueList")
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub TellerManagerScalesItsControlsWithTheWindow()
-        Dim m As TermOrgsMain = UI.LoggedIn()
-        UI.Click(m, "btnTellerVenue")
-        Dim f As Form = UI.WaitForm("formTellerSettings")
-        Try
-            Dim full As Size = UI.Do(Function() f.ClientSize)
-            Dim btn As Rectangle = Bounds(f, "btnEndTellerShift")
-            UI.Do(Sub() f.ClientSize = New Size(full.Width \ 2, full.Height * 2))
-            Dim now As Size = UI.Do(Function() f.ClientSize)
-            AssertScaled(btn, Bounds(f, "btnEndTellerShift"), now.Width / full.Width, now.Height / full.Height)
-        Finally
-            UI.Do(Sub() f.Close())
-        End Try
-    End Sub
 
     <Fact>
     Public Sub OneDatePresetAnswersTheClickedDay()

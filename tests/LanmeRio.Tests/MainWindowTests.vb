@@ -211,11 +211,11 @@ Public Class MainWindowTests
                       UI.Find(Of Button)(t, "btnOK").PerformClick()
                   End Sub)
             Assert.Equal("Thermal", ticketPrinter)
-            Dim before As String() = Directory.GetFiles("/root/PDF")
+            Dim before As String() = Directory.GetFiles(UI.PrintFolder)
             Assert.Equal("100103 PRINTED", Ticket(m, "100103", "btnReport", "labTicketError"))
             ' the queue's folder is shared: wait for a new PDF that is this reprint
             Dim until As DateTime = DateTime.Now.AddSeconds(30)
-            While Not Directory.GetFiles("/root/PDF").Except(before).Select(Function(f) PdfText(f)).Any(Function(x) x.Contains("REPRINT") AndAlso x.Contains("100103"))
+            While Not Directory.GetFiles(UI.PrintFolder).Except(before).Select(Function(f) PdfText(f)).Any(Function(x) x.Contains("REPRINT") AndAlso x.Contains("100103"))
                 Assert.True(DateTime.Now < until, "no reprint of 100103 from the Thermal queue")
                 Thread.Sleep(500)
             End While

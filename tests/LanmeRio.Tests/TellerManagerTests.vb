@@ -14,7 +14,6 @@ Public Class TellerManagerTests
         UI.Start()
     End Sub
     Private Const Thermal As String = "Thermal"
-    Private Const PrintFolder As String = "/root/PDF"
 
     <Fact>
     Public Sub AssignVenueMakesTheTellerAssigned()
@@ -399,11 +398,11 @@ Public Class TellerManagerTests
 
     ''' <summary>Runs the action; returns the new PDF of the Thermal queue whose text holds the given words, or Nothing.</summary>
     Private Shared Function Printed(a As Action, words As String) As String
-        Dim before As New HashSet(Of String)(Directory.GetFiles(PrintFolder, "*.pdf"))
+        Dim before As New HashSet(Of String)(Directory.GetFiles(UI.PrintFolder, "*.pdf"))
         a()
         Dim until As DateTime = DateTime.Now.AddSeconds(20)
         Do
-            For Each f As String In Directory.GetFiles(PrintFolder, "*.pdf").Where(Function(x) Not before.Contains(x))
+            For Each f As String In Directory.GetFiles(UI.PrintFolder, "*.pdf").Where(Function(x) Not before.Contains(x))
                 If PdfText(f).Contains(words) Then Return f
             Next
             Thread.Sleep(500)

@@ -13,6 +13,9 @@ Public NotInheritable Class UI
     Private Shared ReadOnly gate As New Object
     Private Shared main As TermOrgsMain
 
+    ''' <summary>Where the Thermal queue's pages land: cups-pdf's ~/PDF, made by stubs/printer.sh.</summary>
+    Public Shared ReadOnly PrintFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
     ''' <summary>
     ''' Starts the UI thread and creates the program's globals (its shared windows among them) on it;
     ''' every test class calls this first, so no window is ever created on a test thread.
