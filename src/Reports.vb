@@ -578,8 +578,8 @@ Public Class Reports
         ar = New VELBERO.tellerTicket
         ar = r
         If ar.flg = 1 Then
-            doc.PrinterSettings.PrinterName = ticketPrinter
             Try
+                doc.PrinterSettings.PrinterName = ticketPrinter
                 doc.Print()
             Catch ex As Exception
                 s = ex.Message

@@ -21,6 +21,8 @@ Public Class Results
 
         rs = wsd.GetResults(track, edate, rcs, rce)
         GetRaceResult()
+        ' Joined only now: Mono raises ValueChanged for the range set above and in InitializeComponent.
+        AddHandler raceNum.ValueChanged, AddressOf raceNum_ValueChanged
 
 srt_load:
 
@@ -30,7 +32,7 @@ srt_load:
 
     End Sub
 
-    Private Sub raceNum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles raceNum.Click
+    Private Sub raceNum_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Race numbers are 1-based; rs.race is indexed by race - 1, so race 1 reads element 0.
         race = CInt(raceNum.Value)
         GetRaceResult()

@@ -273,6 +273,7 @@ Partial Public Class TermOrgsMain
         grp = lstGrp.SelectedItem.ToString
         loadVenues()
         showSelection()
+        loadTellers()
     End Sub
 
     Private Sub lstVen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstVen.Click
@@ -292,6 +293,8 @@ Partial Public Class TermOrgsMain
         loadGroups()
         loadVenues()
         showSelection()
+        balanceTimer_Tick(balanceTimer, EventArgs.Empty)
+        loadTellers()
     End Sub
 
     Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
@@ -301,8 +304,16 @@ Partial Public Class TermOrgsMain
         lid = 0
         gdx = -1
         lstTid.SelectedItems.Clear()
+        lstGrp.ClearSelected()
+        txtResultTid.Text = ""
+        txtTid.Text = ""
         loadVenues()
         showSelection()
+        loadTellers()
+    End Sub
+
+    Private Sub chkDollar_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDollar.CheckedChanged
+        ReportMode = If(chkDollar.Checked, 2, 0)
     End Sub
 
     Private Sub dtp_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtp.ValueChanged
@@ -317,7 +328,7 @@ Partial Public Class TermOrgsMain
         txtTid.Text = tid
         numRace.Minimum = 1
         numRace.Maximum = Math.Max(t.nrs, 1)
-        labNrs.Text = "of " & t.nrs.ToString
+        labNrs.Text = t.nrs.ToString
     End Sub
 
     Private Sub lstTid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstTid.Click
@@ -441,6 +452,7 @@ Partial Public Class TermOrgsMain
 
     Private Sub btnTellerVenue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTellerVenue.Click
         tfm = New formTellerSettings
+        tfm.Top = Screen.PrimaryScreen.WorkingArea.Bottom - tfm.Height
         tfm.Show()
     End Sub
 

@@ -242,7 +242,7 @@ Partial Public Class exportFile
                     'save our new workbook and we are done!
                     txp.Save()
                     labCashReportStatus.Text = "COMPLETE"
-                Catch e As IOException
+                Catch e As Exception
                     If qes.message(3, "FILE", "FILE I/O ERROR") Then
                         labError.Text = e.Message
                     End If

@@ -115,7 +115,7 @@ Partial Public Class exportFile
                     pck.Save()
                     labVenueListStatus.Text = "COMPLETE"
 
-                Catch ioExcp As IOException
+                Catch ioExcp As Exception
                     ' The exception text is shown only when qes.message returns True. The status
                     ' reads ERROR either way.
                     If qes.message(3, "FILE", "FILE I/O ERROR") Then

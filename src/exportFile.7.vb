@@ -172,7 +172,7 @@ Partial Public Class exportFile
                             p.Workbook.Properties.Company = "Example Systems, Inc."
                             p.Save()
                             labBetsReportStatus.Text = "COMPLETE"
-                        Catch ex As IOException
+                        Catch ex As Exception
                             ' labError gets the exception text only when qes.message returns True;
                             ' the status shows ERROR either way.
                             If qes.message(3, "FILE", "FILE I/O ERROR") Then

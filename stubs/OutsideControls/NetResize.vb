@@ -10,10 +10,10 @@ Imports System.Windows.Forms
 Namespace Softgroup.NetResize
 
     ''' <summary>
-    ''' Remembers the bounds of every control inside ParentControl (when the parent form is first
-    ''' shown) together with the parent's client size, and on each Resize of the parent sets every
-    ''' remembered control to those bounds scaled by the parent's new client size over the
-    ''' remembered one. Docked controls are left to the layout engine; their children are scaled.
+    ''' Remembers the bounds of every control inside ParentControl (when the parent's handle is
+    ''' created, before its Load handlers run) together with the parent's client size, and on each
+    ''' Resize of the parent sets every remembered control to those bounds scaled by the parent's new
+    ''' client size over the remembered one. Docked controls are left to the layout engine; their children are scaled.
     ''' </summary>
     Public Class NetResize
         Inherits Component
@@ -40,7 +40,7 @@ Namespace Softgroup.NetResize
                 If parentX IsNot Nothing Then RemoveHandler parentX.Resize, AddressOf Parent_Resize
                 parentX = value
                 If parentX IsNot Nothing Then AddHandler parentX.Resize, AddressOf Parent_Resize
-                If Not initializing Then RecordWhenShown()
+                If Not initializing Then RecordWhenCreated()
             End Set
         End Property
 
@@ -59,22 +59,22 @@ Namespace Softgroup.NetResize
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             initializing = False
-            RecordWhenShown()
+            RecordWhenCreated()
         End Sub
 
-        ' A form is scaled to its font after InitializeComponent, before it is first shown; its layout
-        ' is recorded once that is done, so that the two scalings do not add up.
-        Private Sub RecordWhenShown()
-            Dim f As Form = TryCast(parentX, Form)
-            If f IsNot Nothing AndAlso Not f.Visible Then
-                AddHandler f.Shown, AddressOf Parent_Shown
+        ' A form is scaled to its font at the end of InitializeComponent, before its handle is created;
+        ' its layout is recorded once that is done, so that the two scalings do not add up, and before
+        ' the form's own Load handlers resize it, so that the controls follow that new size.
+        Private Sub RecordWhenCreated()
+            If parentX IsNot Nothing AndAlso Not parentX.IsHandleCreated Then
+                AddHandler parentX.HandleCreated, AddressOf Parent_HandleCreated
             Else
                 RecordLayout()
             End If
         End Sub
 
-        Private Sub Parent_Shown(ByVal sender As Object, ByVal e As EventArgs)
-            RemoveHandler CType(sender, Form).Shown, AddressOf Parent_Shown
+        Private Sub Parent_HandleCreated(ByVal sender As Object, ByVal e As EventArgs)
+            RemoveHandler CType(sender, Control).HandleCreated, AddressOf Parent_HandleCreated
             RecordLayout()
         End Sub
 

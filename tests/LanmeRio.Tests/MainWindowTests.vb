@@ -64,6 +64,8 @@ Public Class MainWindowTests
             Assert.Equal("ABUJA", UI.Text(m, "labGroup"))
             Assert.Equal("ABUJA", grp)
             Assert.Equal({"DELTA CAFE", "EPSILON PUB"}, Texts(m.lstVen))
+            Assert.Equal({"BOB"}, Texts(m.lstAvailableTellers, 1))
+            SelectTrack(m, "AQU")
             UI.Do(Sub()
                       m.lstVen.Items(1).Selected = True
                       UserClick(m.lstVen)
@@ -76,10 +78,17 @@ Public Class MainWindowTests
             Assert.Equal("", grp & ven)
             Assert.Equal(0L, lid)
             Assert.Equal(5, Texts(m.lstVen).Length)
+            Assert.Equal({"", "", ""}, {tid, UI.Text(m, "txtResultTid"), UI.Text(m, "txtTid")})
+            Assert.Equal(-1, UI.Do(Function() m.lstGrp.SelectedIndex))
+            Assert.Equal({"TOM", "ANN", "BOB", "EVE"}, Texts(m.lstAvailableTellers, 1))
 
+            Dim northBalance As String = UI.Text(m, "labBankBalance")
             UI.Click(m, "btnOrg")
             Assert.Equal("SOUTH", UI.Text(m, "labOrganization"))
             Assert.Equal("SOUTH", org)
+            Assert.Equal({"EVE"}, Texts(m.lstAvailableTellers, 1))
+            Assert.Equal(UI.Do(Function() wsd.GetBalance(cy.org(odx).bnk).bal.ToString("N")), UI.Text(m, "labBankBalance"))
+            Assert.NotEqual(northBalance, UI.Text(m, "labBankBalance"))
             Assert.Equal({"PORT"}, UI.Do(Function() m.lstGrp.Items.Cast(Of String).ToArray()))
             Assert.Equal({"ZETA BAR", "ETA KIOSK"}, Texts(m.lstVen))
             UI.Click(m, "btnOrg")
@@ -102,10 +111,10 @@ Public Class MainWindowTests
         Dim m As TermOrgsMain = UI.LoggedIn()
         UI.Do(Sub() m.dtp.Value = Date.Today)
         SelectTrack(m, "MEA")
-        Assert.Equal({"MEA", "MEA", "of 10"}, {UI.Text(m, "txtResultTid"), UI.Text(m, "txtTid"), UI.Text(m, "labNrs")})
+        Assert.Equal({"MEA", "MEA", "10"}, {UI.Text(m, "txtResultTid"), UI.Text(m, "txtTid"), UI.Text(m, "labNrs")})
         Assert.Equal(10D, UI.Do(Function() m.numRace.Maximum))
         SelectTrack(m, "AQU")
-        Assert.Equal({"AQU", "AQU", "of 9"}, {UI.Text(m, "txtResultTid"), UI.Text(m, "txtTid"), UI.Text(m, "labNrs")})
+        Assert.Equal({"AQU", "AQU", "9"}, {UI.Text(m, "txtResultTid"), UI.Text(m, "txtTid"), UI.Text(m, "labNrs")})
         Assert.Equal(9D, UI.Do(Function() m.numRace.Maximum))
         UI.Do(Sub() m.numRace.Value = 1)
         UI.Do(Sub() m.numRace.Value = 2)
@@ -118,6 +127,10 @@ Public Class MainWindowTests
             Assert.Equal({"6", "3", "1", "4", "8"}, Texts(r.lstWPS))
             Assert.Equal("CANDY CANE", Texts(r.lstWPS, 1)(0))
             Assert.Equal({"EXACTA"}, Texts(r.lstExotics, 1))
+            ' another race chosen in the window
+            UI.Do(Sub() r.raceNum.Value = 1)
+            Assert.Equal({"4", "2", "7", "1", "5"}, Texts(r.lstWPS))
+            Assert.Equal({"EXACTA", "TRIFECTA"}, Texts(r.lstExotics, 1))
         Finally
             CloseForm(r)
         End Try
@@ -203,6 +216,9 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ReprintPrintsTheTicketOnTheThermalPrinter()
         Dim m As TermOrgsMain = UI.LoggedIn()
+        ' no printer chosen yet: the error is the answer
+        Assert.DoesNotContain("PRINTED", Ticket(m, "100103", "btnReport", "labTicketError"))
+        Assert.NotEqual("", UI.Text(m, "labTicketError"))
         Dim t As ticket = UI.Do(Function() New ticket)
         UI.Do(Sub() t.Show())
         Try
@@ -243,6 +259,31 @@ Public Class MainWindowTests
         Assert.Contains("100051", s)
         Assert.Contains("100101", s)
         Assert.DoesNotContain("100011", s)
+        ' CANCEL in the date dialog runs no report, though OK closed it before
+        Dim files As String() = Directory.GetFiles(pdfPath)
+        UI.Do(Sub() m.labError.Text = "?")
+        r = UI.Begin(Sub() m.btnTransactions.PerformClick())
+        UI.Click(UI.WaitForm(Function(f) f Is cal), "btnClose")
+        UI.Finish(r)
+        Assert.Equal("?", UI.Text(m, "labError"))
+        Assert.Equal(files, Directory.GetFiles(pdfPath))
+    End Sub
+
+    <Fact>
+    Public Sub DollarBoxGivesTheReportsInDollars()
+        Dim m As TermOrgsMain = UI.LoggedIn()
+        UI.Click(m, "btnReset")
+        Try
+            Dim since As DateTime = DateTime.Now.AddSeconds(-1)
+            UI.Do(Sub() UserClick(m.chkDollar))
+            UI.Click(m, "btnVenueList")
+            Assert.Contains("rpm = 2", NewReport("VenueList", since))
+            UI.Do(Sub() UserClick(m.chkDollar))
+            UI.Click(m, "btnVenueList")
+            Assert.Contains("rpm = 0", NewReport("VenueList", since))
+        Finally
+            UI.Do(Sub() m.chkDollar.Checked = False)
+        End Try
     End Sub
 
     <Fact>

@@ -30,6 +30,54 @@ Public Class StartTests
         UI.Do(Sub() m.Close())
     End Sub
 
+    ''' <summary>
+    ''' Starts the program (LanmeRio.exe, with its own configuration file) in a domain of its own;
+    ''' when its login asks, the settings job given by "job" runs there and the login is cancelled,
+    ''' which ends that start. Returns the domain's "text" afterwards.
+    ''' </summary>
+    Private Shared Function StartOnce(job As String, text As String) As String
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim d As AppDomain = AppDomain.CreateDomain("LanmeRio", Nothing, New AppDomainSetup With {.ApplicationBase = dir, .ConfigurationFile = Path.Combine(dir, "LanmeRio.exe.config")})
+        Try
+            d.SetData("job", job)
+            d.SetData("text", text)
+            d.DoCallBack(AddressOf AtTheLogin)
+            d.ExecuteAssembly(Path.Combine(dir, "LanmeRio.exe"))
+            Return CStr(d.GetData("text"))
+        Finally
+            AppDomain.Unload(d)
+        End Try
+    End Function
+
+    ''' <summary>In the program's domain: waits for its login prompt, saves or reads messageText, cancels.</summary>
+    Public Shared Sub AtTheLogin()
+        Dim t As New Threading.Thread(
+            Sub()
+                Dim q As Form = Nothing
+                While q Is Nothing
+                    Threading.Thread.Sleep(100)
+                    q = Application.OpenForms.OfType(Of Question)().FirstOrDefault(Function(f) f.Visible)
+                End While
+                Dim domain As AppDomain = AppDomain.CurrentDomain
+                If CStr(domain.GetData("job")) = "save" Then
+                    Global.LanmeRio.My.MySettings.Default.messageText = CStr(domain.GetData("text"))
+                    Global.LanmeRio.My.MySettings.Default.Save()
+                Else
+                    domain.SetData("text", Global.LanmeRio.My.MySettings.Default.messageText)
+                End If
+                q.Invoke(New Action(Sub() UI.Find(Of Button)(q, "btnCancel").PerformClick()))
+            End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub SettingsSavedInOneStartAreReadInTheNext()
+        Dim text As String = "SAVED " & Guid.NewGuid().ToString("N")
+        StartOnce("save", text)
+        Assert.Equal(text, StartOnce("read", ""))
+    End Sub
+
     <Fact>
     Public Sub CancelAtTheLoginClosesTheMainWindow()
         Dim m As TermOrgsMain = UI.Do(Function() New TermOrgsMain)

@@ -213,6 +213,8 @@ Public Class TellerManagerTests
             Assert.Equal(Thermal, ticketPrinter)
             UI.Click(t, "btnThermalPrinter")
             Dim w As ticket = CType(UI.WaitForm(Function(f) TypeOf f Is ticket), ticket)
+            ' above the teller manager, on the screen
+            Assert.True(UI.Do(Function() w.Top >= 0 AndAlso w.Bottom <= tfm.Top), "the printer window is off screen")
             Assert.Equal(Thermal, UI.Text(w, "labPrinter"))
             Assert.Equal(Thermal, UI.Do(Function() w.lstPrinters.SelectedItem))
             UI.Click(t, "btnThermalPrinter")

@@ -254,6 +254,13 @@ Public Class WindowsTests
                                                    Assert.Contains("already exists", AnswerQuestion(True))
                                                End Sub)
                      Assert.Equal("ERROR", UI.Text(x, "labCashReportStatus"))
+                     ' the same, answered CANCEL, for a workbook: its save fails, and the error is shown
+                     UI.Do(Sub() x.rdoXls.PerformClick())
+                     Modal(x, "btnVenueList", Sub()
+                                                  AnswerQuestion(False)
+                                                  Assert.Equal("FILE I/O ERROR", AnswerQuestion(True))
+                                              End Sub)
+                     Assert.Equal("ERROR", UI.Text(x, "labVenueListStatus"))
                      ' an empty export folder
                      UI.Do(Sub() x.txtPath.Text = "")
                      Modal(x, "btnDayReport", Sub()
