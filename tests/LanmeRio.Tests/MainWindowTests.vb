@@ -216,7 +216,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ReprintPrintsTheTicketOnTheThermalPrinter()
         Dim m As TermOrgsMain = UI.LoggedIn()
-        ' no printer chosen yet: the error is the answer
+        ' no printer chosen yet (the teller manager's tests may have chosen one): the error is the answer
+        ticketPrinter = "default"
         Assert.DoesNotContain("PRINTED", Ticket(m, "100103", "btnReport", "labTicketError"))
         Assert.NotEqual("", UI.Text(m, "labTicketError"))
         Dim t As ticket = UI.Do(Function() New ticket)
