@@ -19,11 +19,12 @@ Partial Public Class Qax
 
     Private WithEvents Frm As Form
     ''' <summary>
-    ''' The oneDate and twoDatesOK presets replace this instance with a new calendar. The one added
-    ''' to Controls in Load is this first instance.
+    ''' The oneDate and twoDatesOK presets replace this instance with a new calendar and add it to
+    ''' Controls themselves, since FormClosing disposes the one shown before.
     ''' </summary>
     Private WithEvents cal As New Rosnet.rosCalendar
     Private RetValue As Boolean = False
+    Private startLocation As New Point(600, 90)
     Private blnMoving As Boolean = False
     Private MouseDownX As Integer
     Private MouseDownY As Integer
@@ -58,7 +59,7 @@ Partial Public Class Qax
 
     Private Sub Qax_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.Location = New Point(600, 90)
+        Me.Location = startLocation
 
         ' applies for displaying a Date combo
         Me.Controls.Add(cal)
@@ -129,7 +130,9 @@ Partial Public Class Qax
         txtIn.Text = MsgMessage.Replace("|", vbCrLf).Replace("\", vbTab)
         txtOut.Text = Nothing
         choosePresets(Presets)
-        Me.Location = New Point(x, y)
+        startLocation = New Point(x, y)
+        Me.Location = startLocation
+        RetValue = False
         Me.ShowDialog()
         Answer = RetValue
     End Function
@@ -185,6 +188,8 @@ Partial Public Class Qax
                 cal = New Rosnet.rosCalendar
                 cal.Visible = True
                 cal.oneDate = True
+                Me.Controls.Add(cal)
+                cal.Location = New Point(5, 29)
                 ' txtIn is hidden here, so its text reaches the user only through the calendar.
                 cal.msg = txtIn.Text
                 cal.Show()
@@ -199,6 +204,8 @@ Partial Public Class Qax
                 cal = New Rosnet.rosCalendar
                 cal.Visible = True
                 cal.twoDates = True
+                Me.Controls.Add(cal)
+                cal.Location = New Point(5, 29)
                 cal.msg = txtIn.Text
                 cal.Show()
                 AddHandler cal.sDateChanged, AddressOf OnsDateChanged
