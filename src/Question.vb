@@ -16,6 +16,7 @@ Public Class Question
 
         Me.Text = tle
         modeX = m
+        RetValue = False
 
         ' "|" in the message becomes a line break, so callers write "first|second" for two lines.
         msg = msg.Replace("|", Chr(13) & Chr(10))
@@ -28,6 +29,16 @@ Public Class Question
         txtPassword.Text = Nothing
 
         If m = 0 Then
+
+            labCmy.Visible = True
+            labUser.Visible = True
+            labPassword.Visible = True
+
+            txtCmy.Visible = True
+            txtUser.Visible = True
+            txtPassword.Visible = True
+            btnCancel.Visible = True
+            chkSaveDetails.Visible = True
 
             If My.Settings.saveSettings Then
                 txtCmy.Text = My.Settings.lastCmy
@@ -139,6 +150,7 @@ Public Class Question
         userOut = txtUser.Text
         passOut = txtPassword.Text
         commOut = txtCmy.Text
+        textOut = txtOut.Text.Trim
 
         txtCmy.Focus()
 
