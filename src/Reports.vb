@@ -52,6 +52,7 @@ Public Class Reports
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Throw
         End Try
     End Sub
     Private Function displayPDF(ByVal s As String) As String
@@ -60,7 +61,12 @@ Public Class Reports
         Else
             If s.EndsWith(".pdf") Then
                 TermOrgsMain.showWaiting()
-                downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
+                Try
+                    downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
+                Catch ex As Exception
+                    TermOrgsMain.showWaiting()
+                    Return ex.Message
+                End Try
                 System.Threading.Thread.Sleep(2000)
                 TermOrgsMain.showWaiting()
                 showPDF(s)
@@ -328,7 +334,7 @@ Public Class Reports
                             OpenSubKey("App Paths"). _
                             OpenSubKey("AcroRd32.exe"). _
                             GetValue(String.Empty).ToString()
-        procInfo.Arguments = FilePath
+        procInfo.Arguments = "/p /h """ & FilePath & """"
         procInfo.CreateNoWindow = True
         procInfo.WindowStyle = ProcessWindowStyle.Hidden
         procInfo.UseShellExecute = False
@@ -352,10 +358,16 @@ Public Class Reports
         Dim Service As New BELSAVIK.Service1
         Dim s As String = ""
         s = Service.makeUTAccountActivityPDF(ReportMode, sDt, eDt)
-        If s.EndsWith(".pdf") Then
-            downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
-            showPDF(s)
-            s = "success"
+        If s Is Nothing Then
+            s = "PDF NOT CREATED"
+        ElseIf s.EndsWith(".pdf") Then
+            Try
+                downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
+                showPDF(s)
+                s = "success"
+            Catch ex As Exception
+                s = ex.Message
+            End Try
         End If
         Cursor.Current = Cursors.Default
         Return s
@@ -365,10 +377,16 @@ Public Class Reports
         Dim Service As New BELSAVIK.Service1
         Dim s As String = ""
         s = Service.makeUTAccountDetailPDF(ReportMode, sDt, eDt)
-        If s.EndsWith(".pdf") Then
-            downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
-            showPDF(s)
-            s = "success"
+        If s Is Nothing Then
+            s = "PDF NOT CREATED"
+        ElseIf s.EndsWith(".pdf") Then
+            Try
+                downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & s)
+                showPDF(s)
+                s = "success"
+            Catch ex As Exception
+                s = ex.Message
+            End Try
         End If
         Cursor.Current = Cursors.Default
         Return s
@@ -664,8 +682,11 @@ Public Class Reports
                 .DrawString(ar.tic, f10, Brushes.Black, 60, y)
                 y += 20
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
+                pn.Dispose()
+                If Not i Is Nothing Then i.Dispose()
             End With
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Function GenerateBarCode(ByVal s As String) As Drawing.Image
