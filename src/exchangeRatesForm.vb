@@ -127,11 +127,11 @@ Public Class exchangeRatesForm
             rid = wsd.SetLocalRate(org, BreaksValue)
             If rid = "success" Then
                 cy.org(odx).exz = BreaksValue
-                ' The "N" format keeps two decimals with group separators, e.g. 1234.5678 shows as
-                ' "1,234.57" in a US culture; Double.Parse accepts the separators on the next
+                ' The "R" format keeps every digit of the saved value, e.g. 1234.5678 shows as
+                ' "1234.5678", so Double.Parse returns the same rate on the next
                 ' save. Writing the text raises TextChanged, which turns the LED green if the flag
                 ' was clear.
-                txtLocalRate.Text = BreaksValue.ToString("N")
+                txtLocalRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "LOCAL EXCHANGE RATE NOT CHANGED"
             End If
@@ -149,7 +149,7 @@ Public Class exchangeRatesForm
             rid = wsd.SetBaseRate(org, BreaksValue)
             If rid = "success" Then
                 cy.org(odx).exr = BreaksValue
-                txtBaseRate.Text = BreaksValue.ToString("N")
+                txtBaseRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "BASE EXCHANGE RATE NOT CHANGED"
             End If
@@ -168,7 +168,7 @@ Public Class exchangeRatesForm
             rid = wsd.SetOrgRate(org, BreaksValue)
             If rid = "success" Then
                 cy.org(odx).exy = BreaksValue
-                txtOrganizationRate.Text = BreaksValue.ToString("N")
+                txtOrganizationRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "ORG EXCHANGE RATE NOT CHANGED"
             End If
@@ -192,7 +192,7 @@ Public Class exchangeRatesForm
             ' is shown in labError.
             If rid = "complete" Then
                 cy.org(odx).exo = BreaksValue
-                txtUKPotsRate.Text = BreaksValue.ToString("N")
+                txtUKPotsRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "UK POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If
@@ -212,7 +212,7 @@ Public Class exchangeRatesForm
             rid = wsd.SetIEPotsRate(org, BreaksValue)
             If rid = "complete" Then
                 cy.org(odx).exv = BreaksValue
-                txtIEPotsRate.Text = BreaksValue.ToString("N")
+                txtIEPotsRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "IE POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If
@@ -232,7 +232,7 @@ Public Class exchangeRatesForm
             rid = wsd.SetSEPotsRate(org, BreaksValue)
             If rid = "complete" Then
                 cy.org(odx).exu = BreaksValue
-                txtSEPotsRate.Text = BreaksValue.ToString("N")
+                txtSEPotsRate.Text = BreaksValue.ToString("R")
             Else
                 labError.Text = "SE POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If
