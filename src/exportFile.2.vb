@@ -105,8 +105,8 @@ Partial Public Class exportFile
             Catch e As IOException
                 If qes.message(3, "FILE", "FILE I/O ERROR") Then
                     labError.Text = e.Message
-                    Return String.Empty
                 End If
+                Return String.Empty
             End Try
         End If
         Me.Cursor = Cursors.Default
