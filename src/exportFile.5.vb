@@ -29,13 +29,13 @@ Partial Public Class exportFile
         fnm = qualifyFolder(txtDayReport)
 
         If (fnm = String.Empty) Then
-            labDayReportStatus.Text = "ERROR" : Exit Sub
+            labDayReportStatus.Text = "ERROR" : Me.Cursor = Cursors.Default : Exit Sub
         End If
         ' This check runs before any file is touched, so an existing file at fnm is left as it was
         ' when there are no pool rows. Because of this, the pools loop below always runs at least
         ' once.
         If (pp.ctps = 0) Then
-            labDayReportStatus.Text = "NO TRANSACTIONS" : Exit Sub
+            labDayReportStatus.Text = "NO TRANSACTIONS" : Me.Cursor = Cursors.Default : Exit Sub
         End If
 
         If (rdoXls.Checked) Then
@@ -219,6 +219,7 @@ Partial Public Class exportFile
         ElseIf (rdoXml.Checked) Then
 
             ' START OF XML =================================================
+            Try
             Using xw As XmlWriter = XmlWriter.Create(fnm, xml)
 
                 Try
@@ -301,11 +302,16 @@ Partial Public Class exportFile
                 End Try
 
             End Using
+            Catch ex As Exception
+                If (qes.message(3, "FILE", "FILE I/O ERROR")) Then labError.Text = ex.Message
+                labDayReportStatus.Text = "ERROR"
+            End Try
             ' END OF XML =================================================
 
         ElseIf (rdoTxt.Checked) Then
 
             ' START OF TXT =================================================
+            Try
             Using sw As StreamWriter = New StreamWriter _
                     (File.Open(fnm, FileMode.Create))
 
@@ -335,10 +341,10 @@ Partial Public Class exportFile
                         ' Fields are joined with commas in the order spt, amt, pay, cnt, avg, with
                         ' no header line.
                         ot = pp.spt(i).spt & "," & _
-                             pp.spt(i).amt.ToString("N") & "," & _
-                             pp.spt(i).pay.ToString("N") & "," & _
-                             pp.spt(i).cnt.ToString("N") & "," & _
-                             pp.spt(i).avg.ToString("N")
+                             pp.spt(i).amt.ToString("F") & "," & _
+                             pp.spt(i).pay.ToString("F") & "," & _
+                             pp.spt(i).cnt.ToString("F") & "," & _
+                             pp.spt(i).avg.ToString("F")
                         sw.WriteLine(ot)
                     Next
 
@@ -348,10 +354,10 @@ Partial Public Class exportFile
                         ' pay, cnt, avg.
                         ot = pp.tps(i).tpl & "," & _
                              pp.tps(i).tps & "," & _
-                             pp.tps(i).amt.ToString("N") & "," & _
-                             pp.tps(i).pay.ToString("N") & "," & _
-                             pp.tps(i).cnt.ToString("N") & "," & _
-                             pp.tps(i).avg.ToString("N")
+                             pp.tps(i).amt.ToString("F") & "," & _
+                             pp.tps(i).pay.ToString("F") & "," & _
+                             pp.tps(i).cnt.ToString("F") & "," & _
+                             pp.tps(i).avg.ToString("F")
                         sw.WriteLine(ot)
                     Next
 
@@ -359,10 +365,10 @@ Partial Public Class exportFile
                     For i = 0 To pp.ctid - 1
                         ot = pp.tid(i).trk & "," & _
                              pp.tid(i).tid & "," & _
-                             pp.tid(i).amt.ToString("N") & "," & _
-                             pp.tid(i).pay.ToString("N") & "," & _
-                             pp.tid(i).cnt.ToString("N") & "," & _
-                             pp.tid(i).avg.ToString("N")
+                             pp.tid(i).amt.ToString("F") & "," & _
+                             pp.tid(i).pay.ToString("F") & "," & _
+                             pp.tid(i).cnt.ToString("F") & "," & _
+                             pp.tid(i).avg.ToString("F")
                         sw.WriteLine(ot)
                     Next
 
@@ -374,6 +380,10 @@ Partial Public Class exportFile
                 End Try
 
             End Using
+            Catch ex As Exception
+                If (qes.message(3, "FILE", "FILE I/O ERROR")) Then labError.Text = ex.Message
+                labDayReportStatus.Text = "ERROR"
+            End Try
             ' END OF TXT =================================================
         End If
 
