@@ -38,11 +38,13 @@ Partial Public Class exportFile
 		fName = qualifyFolder(txtPoolsReport)
 		If fName = String.Empty Then
 			labPoolsReportStatus.Text = "ERROR"
+			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
 		' With no records, no file is created or overwritten.
 		If pr.cnt = 0 Then
 			labPoolsReportStatus.Text = "NO TRANSACTIONS"
+			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
 
@@ -208,10 +210,12 @@ Partial Public Class exportFile
 		fName = qualifyFolder(txtBetsPaidReport)
 		If fName = String.Empty Then
 			labBetsPaidReportStatus.Text = "ERROR"
+			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
 		If pb.cnt = 0 Then
 			labBetsPaidReportStatus.Text = "NO TRANSACTIONS"
+			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
 		If rdoXls.Checked Then
@@ -300,7 +304,7 @@ Partial Public Class exportFile
 						bP = pb.betsPaid(pp).tic & ","
 						bP += pb.betsPaid(pp).cdt & ","
 						bP += pb.betsPaid(pp).ctm & ","
-						bP += pb.betsPaid(pp).pay.ToString("N")
+						bP += pb.betsPaid(pp).pay.ToString("F")
 						lrw.WriteLine(bP)
 					Next
 					labBetsPaidReportStatus.Text = "COMPLETE"
