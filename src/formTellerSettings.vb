@@ -52,6 +52,7 @@ Public Class formTellerSettings
         ' Timer1 on the main form stays stopped while the selected teller rows are read and
         ' rewritten, so its ticks cannot run in the middle of the loop.
         mfm.Timer1.Stop()
+        Try
         If mfm.lstAvailableTellers.SelectedItems.Count() = 0 Then
             updateMessage("NO TELLERS SELECTED")
         Else
@@ -71,9 +72,7 @@ Public Class formTellerSettings
                 dte = DateTime.Now()
                 strDate = dte.ToString("yyyy-MM-dd HH:mm:ss")
 
-                ' The row's Tag takes the selected venue's lid here, before the already-assigned
-                ' check below.
-                itm.Tag = lstVenues.SelectedItems(0).Tag 'get teller venue identity
+                ' The row's Tag takes the venue's lid only after a successful assignment below.
                 teller = itm.SubItems(0).Tag
                 ' A teller id above zero in SubItems(0).Tag means a venue is already assigned. The
                 ' reset paths clear it to Nothing, which compares as 0.
@@ -88,9 +87,11 @@ Public Class formTellerSettings
                 venSt = itm.SubItems(2).Text
                 ven = itm.SubItems(5).Text
                 vdr = itm.SubItems(3).Tag
+                elm = lstVenues.FindItemWithText(ven, True, 0, False)
+                If ven <> "" AndAlso Not elm Is Nothing Then venue = elm.Tag
 
-                ' The venue always comes from the single selected venue, so every selected teller
-                ' in this loop is sent the same venue id.
+                ' The venue id comes from the venue named in the row, falling back to the
+                ' selected venue when that name is not found in the list.
                 Result = wsd.tellerSetupVenue(venue, 0, manager, cmy, org, vdr, ven,
                                                       venSt, lid, teId, i, strDate)
                 ' This reply is comma separated: field 0 is the status and field 1 the new teller
@@ -108,6 +109,7 @@ Public Class formTellerSettings
                     End If
                     ' Storing the returned id makes later drop, sweep, float, end-shift and reset
                     ' calls treat this row as assigned.
+                    itm.Tag = venue 'get teller venue identity
                     itm.SubItems(0).Tag = rsp(1)
                     itm.SubItems(3).BackColor = Color.LightGreen
                     itm.SubItems(3).Text = "YES"
@@ -127,7 +129,9 @@ Public Class formTellerSettings
             Next
 
         End If
+        Finally
         mfm.Timer1.Start()
+        End Try
     End Sub
 
     Private Sub btnTellerType_Click(sender As Object, e As EventArgs) Handles btnTellerType.Click
@@ -164,6 +168,7 @@ Public Class formTellerSettings
             Exit Sub
         End If
         mfm.Timer1.Stop()
+        Try
         Dim rsp = ""
         Dim dt As String
         Dim amt As Double
@@ -200,7 +205,9 @@ Public Class formTellerSettings
             ' The amount is reset only after a loop over selected tellers has run.
             txtTellerDropAmount.Text = "0.00"
         End If
+        Finally
         mfm.Timer1.Start()
+        End Try
     End Sub
 
     Private Sub btnTillSweep_Click(sender As Object, e As EventArgs) Handles btnTillSweep.Click
@@ -380,6 +387,7 @@ Public Class formTellerSettings
                     If res(0) = "success" Then
                         Dim znd = tfm.lstVenues.FindItemWithText(ven, True, 0, False)      'get the venue in the lstVenues
                         If Not znd Is Nothing Then tfm.lstVenues.Items.Item(znd.Index).BackColor = Color.Empty     'unassign it
+                        If Not znd Is Nothing Then znd.SubItems(0).Tag = 0
                         ' Clearing both Tags returns the row to the unassigned state that the
                         ' assign and type checks test for.
                         itm.Tag = 0                'remove attached teller ID
@@ -408,11 +416,11 @@ Public Class formTellerSettings
             updateMessage("UNATHORIZED USER LEVEL " & managerLevel.ToString)
             Exit Sub
         End If
-        mfm.Timer1.Stop()
-        labTicketCancelResult.Text = Nothing
         ' labLid is filled only by displayTicket. If no ticket was displayed, the label is empty
         ' and Long.Parse throws.
         Dim lid As Long = Long.Parse(labLid.Text)
+        mfm.Timer1.Stop()
+        labTicketCancelResult.Text = Nothing
         Dim ven As String = labVen.Text
         Dim dte As Date = DateTime.Now()
         Dim dt As String = dte.ToString("yyyy-MM-dd HH:mm:ss")
@@ -747,6 +755,7 @@ Public Class formTellerSettings
                             Dim elm = tfm.lstVenues.FindItemWithText(vd, True, 0, False)      'get the venue in the lstVenues
                             If Not elm Is Nothing Then
                                 elm.BackColor = Color.Empty     'unassign it
+                                elm.SubItems(0).Tag = 0
                                 itm.SubItems(3).BackColor = Color.Empty
                                 itm.SubItems(4).BackColor = Color.Empty
                             End If
