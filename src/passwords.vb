@@ -185,8 +185,6 @@ Public Class passwords
         Dim r, e1, e2, r0 As String
         Dim l As Integer
         If managerLevel < 3 Then
-            chkAddTellerTable.Visible = True
-            chkAddTellerTable.Checked = True
             If btnAddUser.Text = "NEW USER" Then
                 If lstGroups.SelectedItems.Count = 0 Then
                     labError.Text = "SELECT GROUP"
@@ -195,6 +193,8 @@ Public Class passwords
                 btnAddUser.Text = "ADD USER"
                 resetNewUser(True)
                 setLevel("4")
+                chkAddTellerTable.Visible = True
+                chkAddTellerTable.Checked = True
                 Return
             End If
             r = ""
