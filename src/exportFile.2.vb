@@ -252,6 +252,7 @@ Partial Public Class exportFile
         ElseIf rdoXml.Checked Then
             ' Ending the Using block closes the writer, and that is what writes the buffered XML
             ' to the file.
+            Try
             Using xml As XmlWriter = XmlWriter.Create(fname, xmlSettings)
                 Try
                     xml.WriteStartDocument()
@@ -293,9 +294,14 @@ Partial Public Class exportFile
                     labCashReportStatus.Text = "ERROR"
                 End Try
             End Using
+            Catch e As Exception
+                If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = e.Message
+                labCashReportStatus.Text = "ERROR"
+            End Try
         ElseIf rdoTxt.Checked Then
             ' The text file has no header row. Each record becomes one comma-separated line, and
             ' the values are not quoted.
+            Try
             Using txt As StreamWriter = New StreamWriter(File.Open(fname, FileMode.OpenOrCreate))
                 Try
                     For i = 0 To CInt(tx.ntx - 1)
@@ -335,6 +341,10 @@ Partial Public Class exportFile
                     labCashReportStatus.Text = "ERROR"
                 End Try
             End Using
+            Catch e As Exception
+                If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = e.Message
+                labCashReportStatus.Text = "ERROR"
+            End Try
         End If
         Me.Cursor = Cursors.Default
     End Sub

@@ -128,6 +128,7 @@ Partial Public Class exportFile
 
         ElseIf rdoXml.Checked Then
             'use XmlWriter to write the document 
+            Try
             Using writer As XmlWriter = XmlWriter.Create(fileName, xmlSettings)
 
                 Try
@@ -167,12 +168,17 @@ Partial Public Class exportFile
                 End Try
 
             End Using
+            Catch ioExcp As Exception
+                If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = ioExcp.Message
+                labVenueListStatus.Text = "ERROR"
+            End Try
 
         ElseIf rdoTxt.Checked Then
 
             ' FileMode.Create overwrites an existing file. The text file has no header row and
             ' holds one comma-joined line per terminal in the same field order as the other
             ' formats.
+            Try
             Using writer As New StreamWriter(File.Open(fileName, FileMode.Create))
 
                 Try
@@ -203,6 +209,10 @@ Partial Public Class exportFile
                 End Try
 
             End Using
+            Catch ioExcp As Exception
+                If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = ioExcp.Message
+                labVenueListStatus.Text = "ERROR"
+            End Try
 
         End If
         Me.Cursor = Cursors.Default

@@ -127,6 +127,7 @@ Partial Public Class exportFile
 		ElseIf rdoXml.Checked Then
 			' XmlWriter.Create replaces any existing file. Disposing the writer at End Using
 			' flushes what was written.
+			Try
 			Using wtr As XmlWriter = XmlWriter.Create(fName, xws)
 				Try
 					wtr.WriteStartDocument()
@@ -150,9 +151,14 @@ Partial Public Class exportFile
 					labPoolsReportStatus.Text = "ERROR"
 				End Try
 			End Using
+			Catch exc As Exception
+				If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = exc.Message
+				labPoolsReportStatus.Text = "ERROR"
+			End Try
 		ElseIf rdoTxt.Checked Then
 			' FileMode.Create truncates an existing file, so rows from an earlier export never
 			' remain.
+			Try
 			Using lrw As StreamWriter = New StreamWriter(File.Open(fName, FileMode.Create))
 				Try
 					' Two title lines come before the data, so a reader must skip them before
@@ -175,6 +181,10 @@ Partial Public Class exportFile
 					labPoolsReportStatus.Text = "ERROR"
 				End Try
 			End Using
+			Catch exc As Exception
+				If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = exc.Message
+				labPoolsReportStatus.Text = "ERROR"
+			End Try
 		End If
 		Me.Cursor = Cursors.Default
 	End Sub
@@ -273,6 +283,7 @@ Partial Public Class exportFile
 				End Try
 			End Using
 		ElseIf rdoXml.Checked Then
+			Try
 			Using wtr As XmlWriter = XmlWriter.Create(fName, xws)
 				Try
 					wtr.WriteStartDocument()
@@ -295,7 +306,12 @@ Partial Public Class exportFile
 					labBetsPaidReportStatus.Text = "ERROR"
 				End Try
 			End Using
+			Catch exc As Exception
+				If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = exc.Message
+				labBetsPaidReportStatus.Text = "ERROR"
+			End Try
 		ElseIf rdoTxt.Checked Then
+			Try
 			Using lrw As StreamWriter = New StreamWriter(File.Open(fName, FileMode.Create))
 				Try
 					lrw.WriteLine("BetsPaidReport")
@@ -313,6 +329,10 @@ Partial Public Class exportFile
 					labBetsPaidReportStatus.Text = "ERROR"
 				End Try
 			End Using
+			Catch exc As Exception
+				If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = exc.Message
+				labBetsPaidReportStatus.Text = "ERROR"
+			End Try
 		End If
 		Me.Cursor = Cursors.Default
 	End Sub

@@ -184,6 +184,7 @@ Partial Public Class exportFile
                 ElseIf rdoXml.Checked Then
                     ' The XML is written out as the writer is disposed at the end of the Using
                     ' block.
+                    Try
                     Using x As XmlWriter = XmlWriter.Create(xPath, sett)
                         Try
                             x.WriteStartDocument()
@@ -207,9 +208,14 @@ Partial Public Class exportFile
                             labBetsReportStatus.Text = "ERROR"
                         End Try
                     End Using
+                    Catch ex As Exception
+                        If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = ex.Message
+                        labBetsReportStatus.Text = "ERROR"
+                    End Try
                 ElseIf rdoTxt.Checked Then
                     ' FileMode.Create truncates an existing file, so each run replaces the
                     ' previous output.
+                    Try
                     Using ofile As StreamWriter = New StreamWriter(File.Open(xPath, FileMode.Create))
                         Try
                             ofile.WriteLine("BetsReport")
@@ -231,6 +237,10 @@ Partial Public Class exportFile
                             labBetsReportStatus.Text = "ERROR"
                         End Try
                     End Using
+                    Catch ex As Exception
+                        If qes.message(3, "FILE", "FILE I/O ERROR") Then labError.Text = ex.Message
+                        labBetsReportStatus.Text = "ERROR"
+                    End Try
                 End If
 
                 Me.Cursor = Cursors.Default
