@@ -219,6 +219,7 @@ Public Class formTellerSettings
             Exit Sub
         End If
         mfm.Timer1.Stop()
+        Try
         Dim resp = ""
         Dim res() As String = {}
         Dim itm As ListViewItem
@@ -257,7 +258,9 @@ Public Class formTellerSettings
             Next
             txtTellerSweepAmount.Text = "0.00"
         End If
+        Finally
         mfm.Timer1.Start()
+        End Try
     End Sub
 
     Private Sub btnRefreshTickets_Click(sender As Object, e As EventArgs) Handles btnRefreshTickets.Click
@@ -300,6 +303,7 @@ Public Class formTellerSettings
             Exit Sub
         End If
         mfm.Timer1.Stop()
+        Try
         Dim Result = ""
         Dim res() As String = {}
         Dim teller As String
@@ -351,7 +355,9 @@ Public Class formTellerSettings
                 Next
             End If
         End If
+        Finally
         mfm.Timer1.Start()
+        End Try
     End Sub
 
     Private Sub btnEndTellerShift_Click(sender As Object, e As EventArgs) Handles btnEndTellerShift.Click
@@ -830,6 +836,7 @@ Public Class formTellerSettings
             Exit Sub
         End If
         mfm.Timer1.Stop()
+        Try
         ' The venue is loaded only when exactly one teller is selected, that teller has no venue
         ' (Tag 0), and the chosen venue is unassigned.
         If mfm.lstAvailableTellers.SelectedItems.Count = 1 Then
@@ -845,7 +852,9 @@ Public Class formTellerSettings
                 End If
             End If
         End If
+        Finally
         mfm.Timer1.Start()
+        End Try
     End Sub
 
     Private Sub msgTimer_Tick(sender As Object, e As EventArgs) Handles msgTimer.Tick
