@@ -133,6 +133,8 @@ Public Class TellerManagerTests
             UI.Do(Sub()
                       Assert.Equal("NO", Row("EVE").SubItems(3).Text)
                       Assert.NotEqual("", Row("EVE").SubItems(7).Text)
+                      LoadVenue(t, "ZETA BAR", "123")
+                      Assert.Equal(123.0.ToString("N"), Row("EVE").SubItems(8).Text)
                       Raise(t.chkAdminVenues, "OnClick", EventArgs.Empty)
                       Assert.Equal("NO", Row("EVE").SubItems(3).Text)
                       Assert.Equal("", Row("EVE").SubItems(5).Text)
@@ -152,6 +154,8 @@ Public Class TellerManagerTests
             UI.Do(Sub()
                       Assert.Equal("NO", Row("EVE").SubItems(3).Text)
                       Assert.Equal("0.00", Row("EVE").SubItems(9).Text)
+                      LoadVenue(t, "ZETA BAR", "123")
+                      Assert.Equal("ZETA BAR", Row("EVE").SubItems(5).Text)
                       Raise(t.chkAdminVenues, "OnClick", EventArgs.Empty)
                       Assert.Equal("NO", Row("EVE").SubItems(3).Text)
                       Assert.Equal("0.00", Row("EVE").SubItems(9).Text)
@@ -359,12 +363,17 @@ Public Class TellerManagerTests
     Private Shared Sub Assign(t As formTellerSettings, name As String, venue As String, flt As String)
         UI.Do(Sub()
                   SelectOnly(name)
-                  t.txtFloat.Text = flt
-                  t.lstVenues.SelectedItems.Clear()
-                  t.lstVenues.Items.Cast(Of ListViewItem).First(Function(i) i.Text = venue).Selected = True
-                  Raise(t.lstVenues, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                  LoadVenue(t, venue, flt)
                   t.btnAssignVenues.PerformClick()
               End Sub)
+    End Sub
+
+    ''' <summary>Enters the float and clicks the venue, which loads it into the selected teller's row (UI thread).</summary>
+    Private Shared Sub LoadVenue(t As formTellerSettings, venue As String, flt As String)
+        t.txtFloat.Text = flt
+        t.lstVenues.SelectedItems.Clear()
+        t.lstVenues.Items.Cast(Of ListViewItem).First(Function(i) i.Text = venue).Selected = True
+        Raise(t.lstVenues, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
     End Sub
 
     Private Shared Sub EnsureAssigned(t As formTellerSettings, name As String, venue As String)

@@ -261,6 +261,16 @@ Public Class WindowsTests
                                                   Assert.Equal("FILE I/O ERROR", AnswerQuestion(True))
                                               End Sub)
                      Assert.Equal("ERROR", UI.Text(x, "labVenueListStatus"))
+                     ' and for XML, whose writer then can't open the file
+                     UI.Do(Sub()
+                               x.rdoXml.PerformClick()
+                               x.labVenueListStatus.Text = ""
+                           End Sub)
+                     Modal(x, "btnVenueList", Sub()
+                                                  AnswerQuestion(False)
+                                                  Assert.Equal("FILE I/O ERROR", AnswerQuestion(True))
+                                              End Sub)
+                     Assert.Equal("ERROR", UI.Text(x, "labVenueListStatus"))
                      ' an empty export folder
                      UI.Do(Sub() x.txtPath.Text = "")
                      Modal(x, "btnDayReport", Sub()
@@ -371,6 +381,21 @@ Public Class WindowsTests
                      Assert.Equal("", UI.Text(p, "labError"))
                      Assert.DoesNotContain("KEN", Users(p))
                      Assert.Equal("user KEN not found", wsd.GetUserStatus("KEN", "ken1").exm)
+
+                     ' a manager (level 3) is added as a user only, not as a teller
+                     PickRow(p.lstGroups, "ABUJA")
+                     UI.Click(p, "btnAddUser")
+                     UI.Do(Sub()
+                               ClickOn(p.level3)
+                               p.txtUser.Text = "LEE"
+                               p.txtLoginPassword.Text = "lee1"
+                               p.btnAddUser.PerformClick()
+                           End Sub)
+                     Assert.Equal("3", wsd.GetUserStatus("LEE", "lee1").lev.ToString())
+                     Assert.DoesNotContain("LEE", UI.Do(Function() m.lstAvailableTellers.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray()))
+                     PickRow(p.lstUsers, "LEE")
+                     UI.Click(p, "btnDeleteUser")
+                     Assert.DoesNotContain("LEE", Users(p))
                  End Sub)
     End Sub
 
@@ -490,6 +515,12 @@ Public Class WindowsTests
                      Assert.Equal("", UI.Text(x, "labError"))
                      Assert.Equal(11.25F, South().exu)
                      Assert.Equal(11.25F, cy.org(odx).exu)
+                     ' the saved rate stays as typed, so saving it again sends the same rate
+                     UI.Do(Sub()
+                               x.txtLocalRate.Text = "450.125"
+                               x.btnSetLocalRate.PerformClick()
+                           End Sub)
+                     Assert.Equal("450.125", UI.Text(x, "txtLocalRate"))
 
                      ' a rate that is not a number is not sent
                      Dim exz As Single = South().exz
