@@ -557,7 +557,6 @@ Public Class Reports
             With e.Graphics
                 .DrawImage(My.Resources.fenneren_Ticket, New Rectangle(10, 0, 145, 18))
                 y += 20
-                Dim psa() As Single = {1.0F, 1.0F}
                 Dim pn As New Pen(Color.LightGray, 0.5F)
                 y += 25
                 .DrawString("DATE", f, Brushes.Black, 10, y)
@@ -593,7 +592,6 @@ Public Class Reports
         doc = New Drawing.Printing.PrintDocument()
         doc.PrintController = New Drawing.Printing.StandardPrintController
         AddHandler doc.PrintPage, AddressOf Doc_PrintTicket
-        ar = New VELBERO.tellerTicket
         ar = r
         If ar.flg = 1 Then
             Try
@@ -636,7 +634,6 @@ Public Class Reports
                 y += s.Height
                 .DrawString(ar.dat & " " & ar.btm, f10, Brushes.Black, 10, y)
                 y += s.Height
-                Dim psa() As Single = {1.0F, 1.0F}
                 Dim pn As New Pen(Color.LightGray, 0.5F)
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 y += s.Height
@@ -673,8 +670,7 @@ Public Class Reports
                 y += s.Height
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 y += s.Height
-                Dim i As Image = My.Resources.tellerPro1
-                i = GenerateBarCode(ar.tic)
+                Dim i As Image = GenerateBarCode(ar.tic)
                 If Not i Is Nothing Then
                     .DrawImage(i, 30, y, 150, 25)
                 End If
@@ -693,10 +689,10 @@ Public Class Reports
         Dim I As Drawing.Image = Nothing
         Try
             Dim Barcode As New Neodynamic.SDK.Barcode.BarcodeProfessional()
-            Barcode.Symbology = CType(5, Neodynamic.SDK.Barcode.Symbology)
+            Barcode.Symbology = Neodynamic.SDK.Barcode.Symbology.Code128
             Barcode.Code = s
             Barcode.DisplayCode = False
-            Barcode.CodeAlignment = CType(4, Neodynamic.SDK.Barcode.Alignment)
+            Barcode.CodeAlignment = Neodynamic.SDK.Barcode.Alignment.BelowCenter
             I = Barcode.GetBarcodeImage()
         Catch ex As Exception
         End Try
