@@ -38,7 +38,7 @@ Public Class Reports
     Dim printAccPin As Boolean
     Dim proc As Process
     Dim teller() As String
-    Dim ar As VELBERO.tellerTicket
+    Dim printedTicket As VELBERO.tellerTicket
     Private Sub downloadPDF(ByVal uri As String)
         Try
             Dim client As New WebClient()
@@ -592,8 +592,8 @@ Public Class Reports
         doc = New Drawing.Printing.PrintDocument()
         doc.PrintController = New Drawing.Printing.StandardPrintController
         AddHandler doc.PrintPage, AddressOf Doc_PrintTicket
-        ar = r
-        If ar.flg = 1 Then
+        printedTicket = r
+        If printedTicket.flg = 1 Then
             Try
                 doc.PrinterSettings.PrinterName = ticketPrinter
                 doc.Print()
@@ -601,7 +601,7 @@ Public Class Reports
                 s = ex.Message
             End Try
         Else
-            s = ar.tic & "  " & ar.sts
+            s = printedTicket.tic & "  " & printedTicket.sts
         End If
         doc.Dispose()
         RemoveHandler doc.PrintPage, AddressOf Doc_PrintTicket
@@ -627,23 +627,23 @@ Public Class Reports
                 .DrawImage(My.Resources.fenneren_Ticket, New Rectangle(10, 0, 145, 18))
                 y += 20
                 .DrawString("REPRINT", f10, Brushes.LightGray, 150, y)
-                Line1 = ar.grp & ":" & ar.ven
+                Line1 = printedTicket.grp & ":" & printedTicket.ven
                 s = .MeasureString(Line1, f10b)
                 y += s.Height
                 .DrawString(Line1, f10b, Brushes.Black, 10, y)
                 y += s.Height
-                .DrawString(ar.dat & " " & ar.btm, f10, Brushes.Black, 10, y)
+                .DrawString(printedTicket.dat & " " & printedTicket.btm, f10, Brushes.Black, 10, y)
                 y += s.Height
                 Dim pn As New Pen(Color.LightGray, 0.5F)
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 y += s.Height
-                .DrawString(ar.trk.ToUpper(), f10, Brushes.Black, 10, y)
+                .DrawString(printedTicket.trk.ToUpper(), f10, Brushes.Black, 10, y)
                 y += s.Height
-                .DrawString("Race: " & ar.rac.ToString, f10, Brushes.Black, 10, y)
+                .DrawString("Race: " & printedTicket.rac.ToString, f10, Brushes.Black, 10, y)
                 y += s.Height
-                .DrawString("Pool: ₦" & ar.dol & " " & ar.tpl, f10, Brushes.Black, 10, y)
-                If ar.prm = Nothing Then ar.prm = ""
-                Line1 = "Runners: " & ar.prm.ToUpper & " " & ar.txt.Replace(",WT,", "/")
+                .DrawString("Pool: ₦" & printedTicket.dol & " " & printedTicket.tpl, f10, Brushes.Black, 10, y)
+                If printedTicket.prm = Nothing Then printedTicket.prm = ""
+                Line1 = "Runners: " & printedTicket.prm.ToUpper & " " & printedTicket.txt.Replace(",WT,", "/")
                 line = Line1.Length
                 Do While line > 40
                     Tmp = Line1.Substring(0, 40)
@@ -662,20 +662,20 @@ Public Class Reports
                 y += s.Height
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 y += s.Height
-                .DrawString("Bets: " & ar.bts, f10, Brushes.Black, 10, y)
+                .DrawString("Bets: " & printedTicket.bts, f10, Brushes.Black, 10, y)
                 y += s.Height
-                .DrawString("Percentage: " & ar.fpc, f10, Brushes.Black, 10, y)
+                .DrawString("Percentage: " & printedTicket.fpc, f10, Brushes.Black, 10, y)
                 y += s.Height
-                .DrawString("FInal Cost: ₦" & ar.amt, f10, Brushes.Black, 10, y)
+                .DrawString("FInal Cost: ₦" & printedTicket.amt, f10, Brushes.Black, 10, y)
                 y += s.Height
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 y += s.Height
-                Dim i As Image = GenerateBarCode(ar.tic)
+                Dim i As Image = GenerateBarCode(printedTicket.tic)
                 If Not i Is Nothing Then
                     .DrawImage(i, 30, y, 150, 25)
                 End If
                 y += 25
-                .DrawString(ar.tic, f10, Brushes.Black, 60, y)
+                .DrawString(printedTicket.tic, f10, Brushes.Black, 60, y)
                 y += 20
                 .DrawLine(pn, New Point(10, y), New Point(200, y))
                 pn.Dispose()

@@ -119,19 +119,19 @@ Public Class exchangeRatesForm
     ''' </summary>
     Private Sub SetLocalRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
             'Try to SET LOCAL exchange rate exchange and base ===================
-            BreaksValue = Double.Parse(txtLocalRate.Text)
-            rid = wsd.SetLocalRate(org, BreaksValue)
+            newRate = Double.Parse(txtLocalRate.Text)
+            rid = wsd.SetLocalRate(org, newRate)
             If rid = "success" Then
-                cy.org(odx).exz = BreaksValue
+                cy.org(odx).exz = newRate
                 ' The "R" format keeps every digit of the saved value, e.g. 1234.5678 shows as
                 ' "1234.5678", so Double.Parse returns the same rate on the next
                 ' save. Writing the text raises TextChanged, which turns the LED green if the flag
                 ' was clear.
-                txtLocalRate.Text = BreaksValue.ToString("R")
+                txtLocalRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "LOCAL EXCHANGE RATE NOT CHANGED"
             End If
@@ -142,14 +142,14 @@ Public Class exchangeRatesForm
 
     Private Sub SetBaseRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
-            BreaksValue = Double.Parse(txtBaseRate.Text)
-            rid = wsd.SetBaseRate(org, BreaksValue)
+            newRate = Double.Parse(txtBaseRate.Text)
+            rid = wsd.SetBaseRate(org, newRate)
             If rid = "success" Then
-                cy.org(odx).exr = BreaksValue
-                txtBaseRate.Text = BreaksValue.ToString("R")
+                cy.org(odx).exr = newRate
+                txtBaseRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "BASE EXCHANGE RATE NOT CHANGED"
             End If
@@ -160,15 +160,15 @@ Public Class exchangeRatesForm
 
     Private Sub SetOrgRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
             'Try to SET ORG exchange rate exchange and base ===================
-            BreaksValue = Double.Parse(txtOrganizationRate.Text)
-            rid = wsd.SetOrgRate(org, BreaksValue)
+            newRate = Double.Parse(txtOrganizationRate.Text)
+            rid = wsd.SetOrgRate(org, newRate)
             If rid = "success" Then
-                cy.org(odx).exy = BreaksValue
-                txtOrganizationRate.Text = BreaksValue.ToString("R")
+                cy.org(odx).exy = newRate
+                txtOrganizationRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "ORG EXCHANGE RATE NOT CHANGED"
             End If
@@ -179,20 +179,20 @@ Public Class exchangeRatesForm
 
     Private Sub SetUKPotsRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
             'Try to SET UKPots exchange rate exchange and base
-            BreaksValue = Double.Parse(txtUKPotsRate.Text)
+            newRate = Double.Parse(txtUKPotsRate.Text)
             ' POTS rates are rounded to five decimals before sending, e.g. 0.1234567 becomes
             ' 0.12346. Math.Round rounds exact halves to the even digit by default.
-            BreaksValue = Math.Round(BreaksValue, 5)
-            rid = wsd.SetUKPotsRate(org, BreaksValue)
+            newRate = Math.Round(newRate, 5)
+            rid = wsd.SetUKPotsRate(org, newRate)
             ' The POTS service calls report success as "complete", not "success"; any other reply
             ' is shown in labError.
             If rid = "complete" Then
-                cy.org(odx).exo = BreaksValue
-                txtUKPotsRate.Text = BreaksValue.ToString("R")
+                cy.org(odx).exo = newRate
+                txtUKPotsRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "UK POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If
@@ -203,16 +203,16 @@ Public Class exchangeRatesForm
 
     Private Sub SetIEPotsRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
             'Try to SET iepots exchange rate exchange and base
-            BreaksValue = Double.Parse(txtIEPotsRate.Text)
-            BreaksValue = Math.Round(BreaksValue, 5)
-            rid = wsd.SetIEPotsRate(org, BreaksValue)
+            newRate = Double.Parse(txtIEPotsRate.Text)
+            newRate = Math.Round(newRate, 5)
+            rid = wsd.SetIEPotsRate(org, newRate)
             If rid = "complete" Then
-                cy.org(odx).exv = BreaksValue
-                txtIEPotsRate.Text = BreaksValue.ToString("R")
+                cy.org(odx).exv = newRate
+                txtIEPotsRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "IE POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If
@@ -223,16 +223,16 @@ Public Class exchangeRatesForm
 
     Private Sub SetSEPotsRate()
         If org = "" Then Exit Sub
-        Dim BreaksValue As Double = 0
+        Dim newRate As Double = 0
         Dim rid As String = String.Empty
         Try
             'Try to SET sepots exchange rate exchange and base
-            BreaksValue = Double.Parse(txtSEPotsRate.Text)
-            BreaksValue = Math.Round(BreaksValue, 5)
-            rid = wsd.SetSEPotsRate(org, BreaksValue)
+            newRate = Double.Parse(txtSEPotsRate.Text)
+            newRate = Math.Round(newRate, 5)
+            rid = wsd.SetSEPotsRate(org, newRate)
             If rid = "complete" Then
-                cy.org(odx).exu = BreaksValue
-                txtSEPotsRate.Text = BreaksValue.ToString("R")
+                cy.org(odx).exu = newRate
+                txtSEPotsRate.Text = newRate.ToString("R")
             Else
                 labError.Text = "SE POTS EXCHANGE RATE NOT CHANGED EX:- " & rid
             End If

@@ -31,7 +31,7 @@ Public Class formTellerSettings
         Dim Result = ""
         Dim venId = ""
         Dim strDate = ""
-        Dim i As Double
+        Dim flt As Double
         Dim teller As Long
         Dim venue As Long
         Dim lid As Integer
@@ -59,7 +59,7 @@ Public Class formTellerSettings
             ' The float is parsed once with en-US rules and applied to every selected teller. For
             ' example, "$1,250.50" gives 1250.5. A minus sign or empty text makes Parse throw,
             ' because those number styles allow neither.
-            i = Double.Parse(txtFloat.Text, NumberStyles.AllowDecimalPoint Or NumberStyles.AllowThousands Or NumberStyles.AllowCurrencySymbol, New CultureInfo("en-US"))
+            flt = Double.Parse(txtFloat.Text, NumberStyles.AllowDecimalPoint Or NumberStyles.AllowThousands Or NumberStyles.AllowCurrencySymbol, New CultureInfo("en-US"))
 
             For Each itm In mfm.lstAvailableTellers.SelectedItems
                 ' This check is inside the loop, so with no venue selected the message repeats for
@@ -93,7 +93,7 @@ Public Class formTellerSettings
                 ' The venue id comes from the venue named in the row, falling back to the
                 ' selected venue when that name is not found in the list.
                 Result = wsd.tellerSetupVenue(venue, 0, manager, cmy, org, vdr, ven,
-                                                      venSt, lid, teId, i, strDate)
+                                                      venSt, lid, teId, flt, strDate)
                 ' This reply is comma separated: field 0 is the status and field 1 the new teller
                 ' id. The drop, sweep and end-shift replies are split on ";" instead.
                 rsp = Result.Split(",")
@@ -115,8 +115,8 @@ Public Class formTellerSettings
                     itm.SubItems(3).Text = "YES"
                     ' Columns 8 and 9 both take the float, formatted with "N" in the current
                     ' culture. Under en-US, 1250.5 shows as "1,250.50".
-                    itm.SubItems(8).Text = i.ToString("N")
-                    itm.SubItems(9).Text = i.ToString("N")         'Tflt
+                    itm.SubItems(8).Text = flt.ToString("N")
+                    itm.SubItems(9).Text = flt.ToString("N")         'Tflt
                     ' Lets the list repaint between remote calls when many tellers are selected.
                     Application.DoEvents()
                 Else
