@@ -87,7 +87,7 @@ Public Class formTellerSettings
                 venSt = itm.SubItems(2).Text
                 ven = itm.SubItems(5).Text
                 vdr = itm.SubItems(3).Tag
-                elm = lstVenues.FindItemWithText(ven, True, 0, False)
+                elm = lstVenues.FindItemWithText(ven, True, 0, False)      'get the venue in the lstVenues
                 If ven <> "" AndAlso Not elm Is Nothing Then venue = elm.Tag
 
                 ' The venue id comes from the venue named in the row, falling back to the
@@ -99,7 +99,6 @@ Public Class formTellerSettings
                 rsp = Result.Split(",")
 
                 If rsp(0) = "success" Then
-                    elm = lstVenues.FindItemWithText(ven, True, 0, False)      'get the venue in the lstVenues
                     If Not elm Is Nothing Then
                         lstVenues.Items.Item(elm.Index).BackColor = Color.LightGreen     'highlight it
                         ' A venue Tag above zero is what lstVenues_DrawItem paints green and what
@@ -392,8 +391,10 @@ Public Class formTellerSettings
                     res = Result.Split(";")
                     If res(0) = "success" Then
                         Dim znd = tfm.lstVenues.FindItemWithText(ven, True, 0, False)      'get the venue in the lstVenues
-                        If Not znd Is Nothing Then tfm.lstVenues.Items.Item(znd.Index).BackColor = Color.Empty     'unassign it
-                        If Not znd Is Nothing Then znd.SubItems(0).Tag = 0
+                        If Not znd Is Nothing Then
+                            tfm.lstVenues.Items.Item(znd.Index).BackColor = Color.Empty     'unassign it
+                            znd.SubItems(0).Tag = 0
+                        End If
                         ' Clearing both Tags returns the row to the unassigned state that the
                         ' assign and type checks test for.
                         itm.Tag = 0                'remove attached teller ID
