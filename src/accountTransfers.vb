@@ -132,6 +132,7 @@ Public Class accountTransfers
           lit = New System.Windows.Forms.ListViewItem : lit.Text = "ERROR " & tf.dbl.ToString("N") & " " & xc
           lit.SubItems.Add("FROM " & venS.ToString & " TO " & venD.ToString)
         End If
+        If tf.exm <> "success" Then Exit Sub
         '
         Dim sex, dex, nli As String : sex = "" : dex = ""
         '
@@ -335,7 +336,7 @@ Public Class accountTransfers
   '
   Private Sub lstGrp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstGrp.Click
     If lstGrp.SelectedItems.Count > 0 Then
-      allGrps = False : gd = lstGrp.SelectedItems(0).Index : displayVenues()
+      allOrgs = False : allGrps = False : gd = lstGrp.SelectedItems(0).Index : displayVenues()
     End If
   End Sub
   '
@@ -386,6 +387,7 @@ Public Class accountTransfers
       m = "DEPOSIT FUNDS||HOLDING BALANCE= " & dv.bal.ToString("N") & "||DEPOSIT    " & v.ToString("N") & " " & xc
       If Not qes.message(3, "TRANSFER FUNDS", m) Then Exit Sub
       '
+      If ReportMode = 0 Then v = CDec((v / CDec(xy)).ToString("0.00")) Else If ReportMode = 1 Then v = CDec((v / CDec(xz)).ToString("0.00")) Else If ReportMode = 2 Then v = CDec((v / CDec(xr)).ToString("0.00"))
       tf = New VELBERO.Ibalance : tf = wsx.transferFunds(lid, lid, v, "deposit", "DEPOSIT HOLDING")
       If tf.exm = "success" Then
         If ReportMode = 0 Then tf.dbl = xy * tf.dbl Else If ReportMode = 1 Then tf.dbl = xz * tf.dbl Else If ReportMode = 2 Then tf.dbl = xr * tf.dbl
@@ -393,6 +395,7 @@ Public Class accountTransfers
       Else
         labComplete.Text = tf.exm
       End If
+      If tf.exm <> "success" Then Exit Sub
       '
       d6 = System.DateTime.Now : dx = d6.ToString("yyyy-MM-dd HH:mm:ss")
       '

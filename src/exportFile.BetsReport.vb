@@ -146,13 +146,13 @@ Partial Public Class exportFile
                                 .Cells.AutoFitColumns(0)
 
                                 ' For these cmy values the page header shows dates as dd-MM-yyyy,
-                                ' so yyyy-MM-dd becomes dd-MM-yyyy. The text is parsed from sDt
-                                ' and eDt with the current culture and replaces sd and ed for the
+                                ' so yyyy-MM-dd becomes dd-MM-yyyy. The text is parsed from sd
+                                ' and ed with the current culture and replaces them for the
                                 ' header only.
                                 If cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT" Then
-                                    Dim d As Date = DateTime.Parse(sDt)
+                                    Dim d As Date = DateTime.Parse(sd)
                                     sd = d.ToString("dd-MM-yyyy")
-                                    d = DateTime.Parse(eDt)
+                                    d = DateTime.Parse(ed)
                                     ed = d.ToString("dd-MM-yyyy")
                                 End If
                                 .HeaderFooter.OddHeader.CenteredText = "BETS REPORT     " + sd + "  -  " + ed

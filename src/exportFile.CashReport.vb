@@ -219,12 +219,11 @@ Partial Public Class exportFile
                     End Using
 
                     wkst.Cells.AutoFitColumns(0)
-                    ' For ATR and UKT, the header shows sDt and eDt reformatted as dd-MM-yyyy
-                    ' instead of the sd and ed passed in. DateTime.Parse reads them in the current
-                    ' culture.
+                    ' For ATR and UKT, the header shows the sd and ed passed in reformatted as
+                    ' dd-MM-yyyy. DateTime.Parse reads them in the current culture.
                     If cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT" Then
-                        sd = DateTime.Parse(sDt).ToString("dd-MM-yyyy")
-                        ed = DateTime.Parse(eDt).ToString("dd-MM-yyyy")
+                        sd = DateTime.Parse(sd).ToString("dd-MM-yyyy")
+                        ed = DateTime.Parse(ed).ToString("dd-MM-yyyy")
                     End If
                     wkst.HeaderFooter.OddHeader.CenteredText = "CASH REPORT     " & sd & "  -  " & ed
                     ' These are EPPlus header and footer codes, and Excel replaces them with page,

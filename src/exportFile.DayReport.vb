@@ -170,13 +170,13 @@ Partial Public Class exportFile
                     ' measures wider.
                     ews.Cells.AutoFitColumns(0)
 
-                    ' Only for these cmy values are the header dates rebuilt from sDt and eDt as
+                    ' Only for these cmy values are the header dates rebuilt from sd and ed as
                     ' dd-MM-yyyy. Date.Parse uses the current culture, and a parse failure lands
                     ' in the Catch below with status ERROR. ToUpper makes the match
                     ' case-insensitive.
                     If (cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT") Then
-                        sd = Date.Parse(sDt).ToString("dd-MM-yyyy")
-                        ed = Date.Parse(eDt).ToString("dd-MM-yyyy")
+                        sd = Date.Parse(sd).ToString("dd-MM-yyyy")
+                        ed = Date.Parse(ed).ToString("dd-MM-yyyy")
                     End If
 
                     ' SET THE DEFAULT PAGE HEADER

@@ -96,12 +96,12 @@ Partial Public Class exportFile
 						sc.Style.Font.Color.SetColor(System.Drawing.Color.White)
 					End Using
 					sws.Cells.AutoFitColumns(0)
-					' For these cmy values, the page header shows sDt and eDt as dd-MM-yyyy
-					' instead of the sd and ed strings passed in. Date.Parse follows the current
+					' For these cmy values, the page header shows the sd and ed strings passed in
+					' as dd-MM-yyyy. Date.Parse follows the current
 					' culture. The data was already fetched, so only the header changes.
 					If cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT" Then
-						sd = Date.Parse(sDt).ToString("dd-MM-yyyy")
-						ed = Date.Parse(eDt).ToString("dd-MM-yyyy")
+						sd = Date.Parse(sd).ToString("dd-MM-yyyy")
+						ed = Date.Parse(ed).ToString("dd-MM-yyyy")
 					End If
 					sws.HeaderFooter.OddHeader.CenteredText = "POOLS REPORT    " & sd & "  -  " & ed
 					' PageNumber and NumberOfPages are Excel header codes that Excel fills in when
@@ -263,8 +263,8 @@ Partial Public Class exportFile
 					End Using
 					sws.Cells.AutoFitColumns(0)
 					If cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT" Then
-						sd = Date.Parse(sDt).ToString("dd-MM-yyyy")
-						ed = Date.Parse(eDt).ToString("dd-MM-yyyy")
+						sd = Date.Parse(sd).ToString("dd-MM-yyyy")
+						ed = Date.Parse(ed).ToString("dd-MM-yyyy")
 					End If
 					sws.HeaderFooter.OddHeader.CenteredText = "BETS PAID REPORT     " & sd & "  -  " & ed
 					sws.HeaderFooter.OddFooter.RightAlignedText = String.Format("Page {0} of {1}", ExcelHeaderFooter.PageNumber, ExcelHeaderFooter.NumberOfPages)

@@ -148,12 +148,12 @@ Partial Public Class exportFile
                     ' Autofit runs after the fixed widths, so it replaces them. The argument 0 is
                     ' the minimum column width.
                     objXLWorksheet.Cells.AutoFitColumns(0)  'Autofit columns for all cells
-                    ' For these two cmy values, the header dates come from sDt and eDt rather than
-                    ' the sd and ed arguments, and are rewritten as day-month-year. Date.Parse
+                    ' For these two cmy values, the header dates from the sd and ed arguments are
+                    ' rewritten as day-month-year. Date.Parse
                     ' uses the current culture, and a value it cannot read throws into the Catch.
                     If cmy.ToUpper = "ATR" Or cmy.ToUpper = "UKT" Then
-                        sd = Date.Parse(sDt).ToString("dd-MM-yyyy")
-                        ed = Date.Parse(eDt).ToString("dd-MM-yyyy")
+                        sd = Date.Parse(sd).ToString("dd-MM-yyyy")
+                        ed = Date.Parse(ed).ToString("dd-MM-yyyy")
                     End If
 
                     objXLWorksheet.HeaderFooter.OddHeader.CenteredText = "TRANSACTIONS    " & sd & "  -  " & ed

@@ -40,7 +40,7 @@ Public Class MainWindowTests
     End Function
 
     ''' <summary>The text of the report PDF named prefix_... that arrived in pdfPath since the given time.</summary>
-    Private Shared Function NewReport(prefix As String, since As DateTime) As String
+    Friend Shared Function NewReport(prefix As String, since As DateTime) As String
         Dim f As String = Directory.GetFiles(pdfPath, prefix & "_*.pdf").Where(Function(x) File.GetLastWriteTime(x) >= since).OrderBy(Function(x) x).LastOrDefault()
         Assert.True(f IsNot Nothing, "no " & prefix & " PDF downloaded into " & pdfPath)
         Return PdfText(f)

@@ -174,6 +174,28 @@ Public Class WindowsTests
     End Sub
 
     <Fact>
+    Public Sub ExportHeadersOfTheDayFirstCommunitiesShowTheChosenRange()
+        WithMain(Sub(m)
+                     Dim folder As String = Nothing
+                     Dim x As exportFile = OpenExport(m, folder)
+                     UI.Do(Sub() x.rdoXls.PerformClick())
+                     Dim was As String = TermOrgsMod.cmy
+                     Try
+                         TermOrgsMod.cmy = "ATR"
+                         For Each kind In {"Transactions", "CashReport", "DayReport", "PoolsReport", "BetsPaidReport", "BetsReport"}
+                             UI.Do(Sub() UI.Find(Of TextBox)(x, "txt" & kind).Text = kind)
+                             Export(x, "btn" & kind, Today.AddDays(-2), Today)
+                             Using p As New ExcelPackage(New FileInfo(Exported(folder, kind, "xlsx")))
+                                 Assert.EndsWith(Today.AddDays(-2).ToString("dd-MM-yyyy") & "  -  " & Today.ToString("dd-MM-yyyy"), p.Workbook.Worksheets(1).HeaderFooter.OddHeader.CenteredText)
+                             End Using
+                         Next
+                     Finally
+                         TermOrgsMod.cmy = was
+                     End Try
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExportsTheBetsReportAsXmlAndAsTxtAfterAFreshStartAndFindsTheStandInsBetsInBoth()
         pb = Nothing    ' a fresh start: no bets-paid report has been fetched
         WithMain(Sub(m)
@@ -467,6 +489,10 @@ Public Class WindowsTests
                      Dim a As accountTransfers = Open(Of accountTransfers)(m, "btnTransferFunds")
                      PickRow(a.lstOrg, "SOUTH")
                      Assert.Equal({"2001", "2002"}, Balances(a).Select(Function(b) b.Split(" "c)(0)).ToArray())
+                     ' a group picked after ALL ORGS is the listed organisation's group alone
+                     UI.Click(a, "btnAllOrgs")
+                     PickRow(a.lstGrp, "PORT")
+                     Assert.Equal({"2001", "2002"}, Balances(a).Select(Function(b) b.Split(" "c)(0)).ToArray())
                      Dim bal = Function(lid As Long) wsd.GetBalance(lid).bal
                      Dim zeta As Double = bal(2001), eta As Double = bal(2002)
 
@@ -490,6 +516,27 @@ Public Class WindowsTests
                      Modal(a, "btnTransfer", Sub() AnswerQuestion(True))
                      Assert.Equal({zeta + 100, eta - 100}, {bal(2001), bal(2002)})
                      Assert.Equal("insufficient funds", UI.Text(a, "labComplete"))
+                     ' the transfer report of the debited venue lists the transfer made and not the refused one
+                     Dim since As DateTime = DateTime.Now
+                     Modal(a, "btnPrintTransfers", Sub() UI.AnswerCalendar(Today, Today))
+                     Dim report As String = MainWindowTests.NewReport("TransfersReport", since)
+                     Assert.Contains("100.00", report)
+                     Assert.DoesNotContain("100,000.00", report)
+
+                     ' a deposit typed in the organisation's currency is sent at its rate
+                     Dim south As VELBERO.orginfo = UI.Do(Function() cy.org.First(Function(o) o IsNot Nothing AndAlso o.org = "SOUTH"))
+                     Dim rate As Single = south.exy
+                     Try
+                         south.exy = 2
+                         PickRow(a.lstOrg, "SOUTH")
+                         PickRow(a.lstVenues, "2001")
+                         UI.Do(Sub() a.txtDepositHolding.Text = "100")
+                         Modal(a, "btnDepositHolding", Sub() AnswerQuestion(True))
+                         Assert.Equal("COMPLETE", UI.Text(a, "labComplete"))
+                         Assert.Equal(zeta + 150, bal(2001))
+                     Finally
+                         south.exy = rate
+                     End Try
                  End Sub)
     End Sub
 
